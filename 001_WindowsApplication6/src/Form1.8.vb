@@ -1,0 +1,135 @@
+Imports Common.Order
+Imports Common.UnitBox
+Imports Common.Territory
+Imports Common.MovesTerritory
+Imports Common.BackendDatabase
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+    Dim gift As gifts
+
+
+#Region "Units"
+
+    Private Sub paintLandUnits(ByRef unit As Common.UnitBox, ByVal number As Integer) 'gets called when loading game.
+        Dim largeSizeFont As New Font("Times New Roman", 8, FontStyle.Bold)
+        Dim smallSizeFont As New Font("Times New Roman", 6, FontStyle.Bold)
+        Dim letterAnchor As New SolidBrush(Color.Black)
+        Dim unitNames As String() = {"infantry", "calvary", "artillery", "knight", "general"}
+        Dim lUnits As Object() = {units.infantrylbl, units.calvarylbl, units.artillerylbl, units.knightlbl, units.generallbl}
+        Dim uImages As Image() = {infantry.Image, calvary.Image, artillery.Image, knight.Image, general.Image}
+        ' unit.unitType must be one of these five names, and the three arrays must stay in the
+        ' same order, because one index picks the name, label offsets and icon together.
+        Dim index As Long = Array.IndexOf(unitNames, unit.unitType)
+        Const umover As Integer = 0
+        Const gover As Integer = 1
+
+        ' Drawing goes onto a copy, so the shared icon image keeps no count from earlier calls.
+        Dim b = New Bitmap(uImages(index))
+        Dim e As Graphics = Graphics.FromImage(b)
+        ' One digit uses the 8pt font and two digits the 6pt font, shifted 1px left. From 100 up
+        ' only "#" is drawn, and the exact count is shown in a tooltip.
+        If number < 10 Then
+            e.DrawString(number.ToString(), largeSizeFont, letterAnchor, lUnits(index)(umover), lUnits(index)(gover))
+        ElseIf number < 100 Then
+            e.DrawString(number.ToString(), smallSizeFont, letterAnchor, lUnits(index)(umover) - 1, lUnits(index)(gover))
+        Else
+            e.DrawString("#", largeSizeFont, letterAnchor, lUnits(index)(umover) - 1, lUnits(index)(gover))
+            Dim tip As New ToolTip()
+            tip.SetToolTip(unit, number.ToString())
+        End If
+        unit.Image = b
+    End Sub
+
+#End Region
+
+#Region "Territories"
+    Private Sub labelSea(ByVal k As Integer)
+        ' Sea zones are stored after the land territories in regions.POI. With pnames upper bound
+        ' 39, sea zone 0 is POI(40).
+        Dim k2 As Integer = k + Common.Names.pnames.GetUpperBound(0) + 1
+        Dim x As Integer = xseaCoords(k)
+        Dim y As Integer = yseaCoords(k)
+        Dim letterAnchor As New SolidBrush(Color.Black)
+        Dim draw As Graphics 'allows us to fill terrs with continent
+        Dim f As New Font(Font, FontStyle.Bold)
+        draw = Graphics.FromImage(map.Image)
+
+        ' A coordinate of 0 or less means no stored position, so the label goes at the
+        ' bounding-box centre, 25px left. With lowestX 100 and largestX 161, 100 + 30.5 - 25 gives
+        ' 105.5, which rounds to 106 in the Integer.
+        If x <= 0 Then
+            x = regions.POI(k2).lowestX + ((regions.POI(k2).largestX - regions.POI(k2).lowestX) / 2) - 25
+        End If
+        If y <= 0 Then
+            y = regions.POI(k2).lowestY + ((regions.POI(k2).largestY - regions.POI(k2).lowestY) / 2)
+        End If
+        draw.DrawString(sealabel(k), f, letterAnchor, x, y)
+        draw.Dispose()
+    End Sub
+
+    Private Sub labelTerritories(ByVal k As Integer) 'draws the labels on the map 
+        'label territories
+        'label fort
+        'label ownership
+        'label the resource
+        Dim letterAnchor As New SolidBrush(Color.Black)
+        Dim yellowColor As New SolidBrush(Color.Yellow)
+        Dim whiteColor As New SolidBrush(Color.White)
+        Dim x As Integer = tInfo(k).xLabelCoord
+        Dim y As Integer = tInfo(k).yLabelCoord
+        Dim draw As Graphics 'allows us to fill terrs with continent
+        Dim f As New Font(Font, FontStyle.Bold)
+        draw = Graphics.FromImage(map.Image)
+        ' owner is looked up in nNames, and nColors must follow the same order, each entry being
+        ' an RGB triple.
+        Dim colorIndex As Integer = Array.IndexOf(countryColors.nNames, tInfo(k).owner)
+        If x <= 0 Then
+            x = regions.POI(k).lowestX + ((regions.POI(k).largestX - regions.POI(k).lowestX) / 2) - 25
+        End If
+        If y <= 0 Then
+            y = regions.POI(k).lowestY + ((regions.POI(k).largestY - regions.POI(k).lowestY) / 2)
+        End If
+        ' When inc is False the territory is whitened and only a 20x12 owner swatch is drawn.
+        ' Otherwise the whole region is filled with the owner colour.
+        If tInfo(k).inc = False Then
+            draw.FillPath(Brushes.White, regions.territoryRegions(k))
+            draw.FillRectangle(New SolidBrush(Color.FromArgb(countryColors.nColors(colorIndex)(0), countryColors.nColors(colorIndex)(1), countryColors.nColors(colorIndex)(2))), x, y, 20, 12)
+        Else 'if player owns it and player doesn't have gift window open then draw color of player
+            draw.FillPath(New SolidBrush(Color.FromArgb(countryColors.nColors(colorIndex)(0), countryColors.nColors(colorIndex)(1), countryColors.nColors(colorIndex)(2))), regions.territoryRegions(k))
+        End If
+
+        'drawing gift change:If player has gift window open then draw color of selected country in gift window
+        If phase = "gifts" Then
+            ' ComboBox2 items must follow the nColors order.
+            draw.FillRectangle(New SolidBrush(Color.FromArgb(countryColors.nColors(gift.ComboBox2.SelectedIndex)(0), countryColors.nColors(gift.ComboBox2.SelectedIndex)(1), countryColors.nColors(gift.ComboBox2.SelectedIndex)(2))), x, y, 20, 12)
+        End If
+
+        'label name of terr and resource:
+        If tInfo(k).resources < 10 Then
+            draw.DrawString(tInfo(k).label, f, letterAnchor, x, y)
+            draw.FillEllipse(letterAnchor, x, y + 15, 15, 15)
+            draw.DrawString(tInfo(k).resources.ToString, f, whiteColor, x + 2, y + 17)
+        Else
+            draw.DrawString(tInfo(k).label, f, letterAnchor, x, y)
+            draw.FillEllipse(letterAnchor, x, y + 15, 20, 20)
+            draw.DrawString(tInfo(k).resources.ToString, f, whiteColor, x + 1, y + 18)
+        End If
+
+        If tInfo(k).port = True Then
+            paintPorts(k)
+        End If
+
+        If tInfo(k).fort > 0 Then
+            ' A 15px yellow disc inside a 17px black one leaves a 1px border.
+            draw.FillEllipse(letterAnchor, x + 15, y - 16, 17, 17)
+            draw.FillEllipse(yellowColor, x + 16, y - 15, 15, 15)
+            draw.DrawString(tInfo(k).fort.ToString, f, letterAnchor, x + 18, y - 13)
+        End If
+
+        draw.Dispose()
+    End Sub
+
+#End Region
+
+End Class
