@@ -33,8 +33,7 @@ Partial Public Class Form1
                         dragging.beachland = 0
                         dragging = 0
                     End If
-                End If
-                If Array.IndexOf(snames, dragging.endcountry) > -1 Then
+                ElseIf Array.IndexOf(snames, dragging.endcountry) > -1 Then
                     If Array.IndexOf(moveRefs.seaReference(Array.IndexOf(snames, dragging.endcountry)), myColor) > -1 Then
                         ' Cargo may land only while its ship has not moved this turn. It then
                         ' frees its cargo slot and gets beachland = 1.

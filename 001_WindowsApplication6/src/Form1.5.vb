@@ -10,4 +10,9 @@ Partial Public Class Form1
             e.Effect = DragDropEffects.Move
         End If
     End Sub
+
+    Private Sub myTerritoryHandler_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+        ' The map takes every dragged unit; myTerritoryHandler_DragDrop decides where it may stop.
+        e.Effect = DragDropEffects.Move
+    End Sub
 End Class

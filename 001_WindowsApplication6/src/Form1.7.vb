@@ -7,6 +7,11 @@ Partial Public Class Form1
     Dim shipofthelineCounter As Integer
     Dim merchantmenCounter As Integer
     Dim frigateCounter As Integer
+    Dim calvaryCounter As Integer
+    Dim artilleryCounter As Integer
+    Dim generalCounter As Integer
+    Dim infantryCounter As Integer
+    Dim knightCounter As Integer
 
     ''' <summary>
     ''' Loads a unit onto this ship in the land-move phase. Only a single ship of the player's own
@@ -91,6 +96,7 @@ Partial Public Class Form1
                         newSplit.BackColor = sender.backcolor
                         newSplit.unitType = sender.unittype
                         newSplit.startCountry = sender.startCountry
+                        newSplit.endCountry = sender.endCountry
                         newSplit.owner = sender.owner
                         If newSplit.unitType = "merchantmen" Then
                             ' The counter keeps names unique, such as merchantmen3. Cargo refers
@@ -145,5 +151,56 @@ Partial Public Class Form1
         End If
     End Sub
 
+
+    ''' <summary>
+    ''' Left button drags one of the player's own land units in the unstack and land move phases. Right
+    ''' button, in the unstack phase, splits one unit off a stack.
+    ''' </summary>
+    Private Sub myUnitHandler_DragStart(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        If sender.owner = FORMREF.nation Then
+            If e.Button = Windows.Forms.MouseButtons.Left AndAlso (phase = "unstack" Or phase = "landmoves") Then
+                dragging = sender
+                sender.DoDragDrop(sender, DragDropEffects.All)
+                sender.bringtofront()
+            ElseIf e.Button = Windows.Forms.MouseButtons.Right AndAlso phase = "unstack" AndAlso sender.number > 1 Then
+                Dim newSplit As New UnitBox()
+                Panel1.Controls.Add(newSplit)
+                newSplit.Left = sender.left + 10
+                newSplit.Top = sender.top + 8
+                newSplit.Size = sender.size
+                newSplit.number = 1
+                newSplit.BackColor = sender.backcolor
+                newSplit.unitType = sender.unittype
+                newSplit.startCountry = sender.startCountry
+                newSplit.endCountry = sender.endCountry
+                newSplit.owner = sender.owner
+                newSplit.build = sender.build
+                newSplit.Name = nextName(newSplit.unitType)
+                newSplit.Region = sender.region
+                AddHandler newSplit.MouseDown, AddressOf myUnitHandler_DragStart
+                sender.number -= 1
+                paintLandUnits(sender, sender.number)
+                paintLandUnits(newSplit, 1)
+                newSplit.Visible = True
+                newSplit.BringToFront()
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A unique name for a new land unit or ship of this type, such as infantry3.
+    ''' </summary>
+    Private Function nextName(ByVal unitType As String) As String
+        Select Case unitType
+            Case "calvary" : nextName = unitType & calvaryCounter : calvaryCounter += 1
+            Case "artillery" : nextName = unitType & artilleryCounter : artilleryCounter += 1
+            Case "general" : nextName = unitType & generalCounter : generalCounter += 1
+            Case "infantry" : nextName = unitType & infantryCounter : infantryCounter += 1
+            Case "knight" : nextName = unitType & knightCounter : knightCounter += 1
+            Case "shipoftheline" : nextName = unitType & shipofthelineCounter : shipofthelineCounter += 1
+            Case "frigate" : nextName = unitType & frigateCounter : frigateCounter += 1
+            Case Else : nextName = unitType & merchantmenCounter : merchantmenCounter += 1
+        End Select
+    End Function
 
 End Class

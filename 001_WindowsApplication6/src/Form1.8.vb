@@ -41,6 +41,92 @@ Partial Public Class Form1
         unit.Image = b
     End Sub
 
+    Private Sub createLandUnits1() 'gets called when loading game: a UnitBox for every land unit of the map file.
+        Dim unitNames As String() = {"calvary", "artillery", "general", "infantry", "knight"}
+        Dim pBox As PictureBox() = {calvary, artillery, general, infantry, knight}
+        Dim placed(Common.Names.pnames.GetUpperBound(0)) As Integer
+        Dim xUnit As Xml.XmlNode
+        ' unitMap is black but where a unit stands, which is filled in its owner's colour.
+        Common.Common.unitMap = New Bitmap(Common.Common.referenceMap.Width, Common.Common.referenceMap.Height)
+        Dim draw As Graphics = Graphics.FromImage(Common.Common.unitMap)
+        draw.Clear(Color.Black)
+        For Each xUnit In mapInfo.SelectNodes("gameInfo/landUnits/unit")
+            Dim u As New Common.UnitBox
+            u.unitType = xUnit.Attributes("type").Value
+            u.owner = xUnit.Attributes("nation").Value
+            u.number = Integer.Parse(xUnit.Attributes("number").Value)
+            u.startCountry = xUnit.Attributes("location").Value
+            u.endCountry = u.startCountry
+            u.Name = nextName(u.unitType)
+            Dim i As Integer = Array.IndexOf(unitNames, u.unitType)
+            Dim k As Integer = Array.IndexOf(Common.Names.pnames, u.startCountry)
+            placeUnit(u, u.owner, pBox(i), i, labelPoint(k, tInfo(k).xLabelCoord, tInfo(k).yLabelCoord), placed(k), draw)
+            paintLandUnits(u, u.number)
+            placed(k) += 1
+            AddHandler u.MouseDown, AddressOf myUnitHandler_DragStart
+        Next
+        draw.Dispose()
+    End Sub
+
+    Private Sub createSeaUnits() 'gets called when loading game: a ShipBox for every ship of the map file.
+        Dim shipNames As String() = {"shipoftheline", "frigate", "merchantmen"}
+        Dim pBox As PictureBox() = {shipoftheline, frigate, merchantmen}
+        Dim label As Object() = {units.shipofthelinelbl, units.frigatelbl, units.merchantmenlbl}
+        Dim placed(Common.Names.snames.GetUpperBound(0)) As Integer
+        Dim xShip As Xml.XmlNode
+        Dim draw As Graphics = Graphics.FromImage(Common.Common.unitMap)
+        For Each xShip In mapInfo.SelectNodes("gameInfo/seaUnits/ship")
+            Dim u As New Common.ShipBox
+            u.unitType = xShip.Attributes("type").Value
+            u.owner = xShip.Attributes("nation").Value
+            u.number = Integer.Parse(xShip.Attributes("number").Value)
+            u.startCountry = xShip.Attributes("location").Value
+            u.endCountry = u.startCountry
+            u.Name = nextName(u.unitType)
+            Dim i As Integer = Array.IndexOf(shipNames, u.unitType)
+            Dim k As Integer = Array.IndexOf(Common.Names.snames, u.startCountry)
+            ' Ship outlines follow the five land unit outlines in unitRegions.
+            placeUnit(u, u.owner, pBox(i), i + 5, labelPoint(k + Common.Names.pnames.Length, xseaCoords(k), yseaCoords(k)), placed(k), draw)
+            placed(k) += 1
+            u.endx = u.Left
+            u.endy = u.Top
+            Dim bmp As New Bitmap(pBox(i).Image)
+            Dim g As Graphics = Graphics.FromImage(bmp)
+            g.DrawString(u.number.ToString(), New Font("Times New Roman", 8, FontStyle.Bold), Brushes.Black, label(i)(0), label(i)(1))
+            u.Image = bmp
+            If u.unitType = "merchantmen" Then
+                AddHandler u.DragDrop, AddressOf myLoadMerchantmen_dragDrop
+                AddHandler u.DragEnter, AddressOf myLoadShips_DragEnter
+                u.AllowDrop = True
+            ElseIf u.unitType = "shipoftheline" Then
+                AddHandler u.DragDrop, AddressOf myLoadShipoftheline_DragDrop
+                AddHandler u.DragEnter, AddressOf myLoadShips_DragEnter
+                u.AllowDrop = True
+            End If
+            AddHandler u.MouseDown, AddressOf myShipHandler_DragStart
+        Next
+        draw.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Puts a unit or ship on the map above its region's label, beside the ones already placed there,
+    ''' in its owner's colour and shaped by unitRegions(shape), and marks it on unitMap.
+    ''' </summary>
+    Private Sub placeUnit(ByVal u As PictureBox, ByVal owner As String, ByVal picture As PictureBox, ByVal shape As Integer, ByVal at As Point, ByVal placed As Integer, ByVal draw As Graphics)
+        Dim cIndex As Integer = Array.IndexOf(countryColors.nNames, owner)
+        Dim ownerColor As Color = Color.FromArgb(countryColors.nColors(cIndex)(0), countryColors.nColors(cIndex)(1), countryColors.nColors(cIndex)(2))
+        Me.Panel1.Controls.Add(u)
+        u.Image = picture.Image
+        u.Size = regions.unitRegions(shape).GetBounds().Size.ToSize()
+        u.Region = New Region(regions.unitRegions(shape))
+        u.Left = at.X + placed * 20
+        u.Top = at.Y - 60
+        u.BackColor = ownerColor
+        u.Visible = True
+        u.BringToFront()
+        draw.FillRectangle(New SolidBrush(ownerColor), u.Left, u.Top, u.Width, u.Height)
+    End Sub
+
 #End Region
 
 #Region "Territories"
@@ -129,6 +215,28 @@ Partial Public Class Form1
 
         draw.Dispose()
     End Sub
+
+    Private Sub paintPorts(ByVal k As Integer) 'marks a port beside territory k's resources
+        Dim at As Point = labelPoint(k, tInfo(k).xLabelCoord, tInfo(k).yLabelCoord)
+        Dim draw As Graphics = Graphics.FromImage(map.Image)
+        draw.FillRectangle(Brushes.Navy, at.X + 22, at.Y + 15, 15, 15)
+        draw.DrawString("P", New Font(Font, FontStyle.Bold), Brushes.White, at.X + 23, at.Y + 16)
+        draw.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Where a region's label goes: its stored x, y, or where one is 0 or less, the middle of its box
+    ''' in POI(k), 25px left, as labelTerritories and labelSea place it.
+    ''' </summary>
+    Private Function labelPoint(ByVal k As Integer, ByVal x As Integer, ByVal y As Integer) As Point
+        If x <= 0 Then
+            x = regions.POI(k).lowestX + ((regions.POI(k).largestX - regions.POI(k).lowestX) / 2) - 25
+        End If
+        If y <= 0 Then
+            y = regions.POI(k).lowestY + ((regions.POI(k).largestY - regions.POI(k).lowestY) / 2)
+        End If
+        Return New Point(x, y)
+    End Function
 
 #End Region
 

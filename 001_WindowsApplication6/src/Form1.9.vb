@@ -258,17 +258,17 @@ Partial Public Class Form1
     ''' incorporation, gifts, then post; each handler sets the phase, swaps in the next done menu
     ''' and reloads the leader page.
     ''' </summary>
-    Private Sub navalDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub navalDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuNavalDone.Click
         phase = "unstack"
         Menu = unstackDone
         adTop.Navigate("http://www.turngame.example/program_leader.php")
     End Sub
-    Private Sub mnuUnstackDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuUnstackDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuUnstackDone.Click
         phase = "landmoves"
         Menu = landDone
         adTop.Navigate("http://www.turngame.example/program_leader.php")
     End Sub
-    Private Sub buyCityDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub buyCityDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnubuyCityDone.Click
         Menu = econDone
         phase = "econDev"
         If Not (pCity Is Nothing) Then
@@ -282,7 +282,7 @@ Partial Public Class Form1
         End If
         adTop.Navigate("http://www.turngame.example/program_leader.php")
     End Sub
-    Private Sub buyseaDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub buyseaDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuBuySeaDone.Click
         Menu = buyCityDone
         phase = "buyCity"
         If Not (buyships Is Nothing) Then
@@ -297,7 +297,7 @@ Partial Public Class Form1
         End If
         adTop.Navigate("http://www.turngame.example/program_leader.php")
     End Sub
-    Private Sub land_done(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub land_done(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuLandDone.Click
         phase = "buyland"
         If buyunits Is Nothing OrElse buyunits.IsDisposed Then
             buyunits = New Form2
@@ -308,7 +308,7 @@ Partial Public Class Form1
         Menu = buyLandDone
         adTop.Navigate("http://www.turngame.example/program_leader.php")
     End Sub
-    Private Sub buyland_done(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub buyland_done(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuBuyLandDone.Click
         ' The previous phase's window is closed before the next one opens, so its purchases can no
         ' longer be changed.
         If Not (buyunits Is Nothing) Then
@@ -324,7 +324,7 @@ Partial Public Class Form1
         Menu = buySeaDone
         adTop.Navigate("http://www.turngame.example/program_leader.php")
     End Sub
-    Private Sub beginTurn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub beginTurn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles beginTurn.Click
         ' Observers get no phase and no menu; only the leader page reloads.
         If nation <> "observer" Then
             phase = "navalmoves"
@@ -333,7 +333,7 @@ Partial Public Class Form1
         End If
         adTop.Navigate("http://www.turngame.example/program_leader.php")
     End Sub
-    Private Sub incorporationDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub incorporationDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles beginNaval.Click
         phase = "gifts"
         If gift Is Nothing OrElse gift.IsDisposed Then
             gift = New gifts
@@ -347,7 +347,7 @@ Partial Public Class Form1
         End If
         adTop.Navigate("http://www.turngame.example/program_leader.php")
     End Sub
-    Private Sub post_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub post_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles post.Click
         ' The gifts window is closed before the file is built, since createFile reads the gift
         ' amounts it has left in giftsHolder.
         If Not gift Is Nothing Then
@@ -356,7 +356,7 @@ Partial Public Class Form1
         createFile()
         Return
     End Sub
-    Private Sub mnueconDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnueconDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnueconDone.Click
         Menu = incorporationDone
         phase = "incorporation"
         If Not (econ Is Nothing) Then
@@ -370,7 +370,7 @@ Partial Public Class Form1
         End If
         adTop.Navigate("http://www.turngame.example/program_leader.php")
     End Sub
-    Private Sub Form1_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub Form1_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         If Not (incBox Is Nothing) Then
             incBox.Close()
         End If

@@ -45,7 +45,7 @@ Partial Public Class Form1
 
     Private debug As Boolean
     'boolean is false if program does not need to download info/resources
-    Private Sub Form1_Load1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load1(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim ii As Integer
         If debug Then
@@ -309,6 +309,11 @@ Partial Public Class Form1
 #End Region
 
 #Region " Windows Form Designer generated code "
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
 
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
