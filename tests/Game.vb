@@ -16,7 +16,15 @@ Module Game
         If server Is Nothing Then
             server = Process.Start(New ProcessStartInfo("mono", "GameServer.exe 8643") With {.WorkingDirectory = gameDir, .UseShellExecute = False})
             AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() server.Kill()
-            Threading.Thread.Sleep(1500)
+            For attempt As Integer = 1 To 100
+                Try
+                    Using listening As New Net.Sockets.TcpClient("127.0.0.1", 8643)
+                    End Using
+                    Exit For
+                Catch ex As Net.Sockets.SocketException
+                    Threading.Thread.Sleep(100)
+                End Try
+            Next
             Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:8643")
         End If
     End Sub
