@@ -29,7 +29,7 @@ Module fourmoves
                                                "eAtlantic", "biscay", "scAtlantic", "gibralter", "barents", "baltic", "bothnia", "costaDelSol", "canary"}
     Friend northFour() = New Object() {"norwegian", "artic", "barents", "skagerrak", "baltic", "bothnia", "nAtlantic", "neAtlantic", "icelandStraits", "ncAtlantic", "english",
                                            "irish", "mAtlantic", "biscay", "eAtlantic", "cAtlantic", "scAtlantic", "gibralter", "canary", "costaDelSol"}
-    Friend englishFour() = New Object() {"north", "skagerrak", "baltic", "bothnia", "norwegian", "artic", "barentsstraits", "irish", "biscay", "nAtlantic", "icelandStraits", "neAtlantic",
+    Friend englishFour() = New Object() {"north", "skagerrak", "baltic", "bothnia", "norwegian", "artic", "barents", "irish", "biscay", "nAtlantic", "icelandStraits", "neAtlantic",
                                              "ncAtlantic", "mAtlantic", "eAtlantic", "cAtlantic", "scAtlantic", "gibralter", "canary", "costaDelSol", "costaBrava", "wMed", "verde"}
     Friend skagerrakFour() = New Object() {"baltic", "bothnia", "north", "norwegian", "artic", "nAtlantic", "neAtlantic", "icelandStraits", "ncAtlantic", "english", "irish", "mAtlantic",
                                                "eAtlantic", "biscay", "cAtlantic", "scAtlantic", "gibralter", "barents"}
@@ -43,7 +43,7 @@ Module fourmoves
     Friend irishFour() = New Object() {"mAtlantic", "nAtlantic", "ncAtlantic", "icelandStraits", "neAtlantic", "norwegian", "artic", "barents", "north", "skagerrak", "english",
                                            "cAtlantic", "eAtlantic", "biscay", "scAtlantic", "gibralter", "costaDelSol", "canary", "baltic"}
     Friend mAtlanticFour() = New Object() {"english", "north", "skagerrak", "baltic", "irish", "ncAtlantic", "nAtlantic", "icelandStraits", "neAtlantic", "norwegian", "artic",
-                                               "barents", "cAtlantic", "eAtlantic", "biscay", "scAtlantic", "gibralter", "grandcanaraybay", "costaDelSol", "verde", "costaBrava",
+                                               "barents", "cAtlantic", "eAtlantic", "biscay", "scAtlantic", "gibralter", "canary", "costaDelSol", "verde", "costaBrava",
                                                "wMed"}
     Friend biscayFour() = New Object() {"english", "north", "skagerrak", "baltic", "norwegian", "artic", "nAtlantic", "irish", "mAtlantic", "ncAtlantic", "icelandStraits", "neAtlantic",
                                              "mAtlantic", "eAtlantic", "cAtlantic", "scAtlantic", "gibralter", "canary", "costaDelSol", "costaBrava", "wMed", "verde"}

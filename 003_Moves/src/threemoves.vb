@@ -44,7 +44,7 @@ Module threemoves
     Friend irishThree() = New Object() {"mAtlantic", "nAtlantic", "ncAtlantic", "icelandStraits", "neAtlantic", "norwegian", "artic", "north", "skagerrak", "english",
                                             "cAtlantic", "eAtlantic", "biscay", "scAtlantic", "gibralter"}
     Friend mAtlanticThree() = New Object() {"english", "north", "skagerrak", "irish", "ncAtlantic", "nAtlantic", "icelandStraits", "neAtlantic", "norwegian", "artic", "cAtlantic",
-                                                "eAtlantic", "biscay", "scAtlantic", "gibralter", "canaray ", "costaDelSol"}
+                                                "eAtlantic", "biscay", "scAtlantic", "gibralter", "canary", "costaDelSol"}
 
 
     Friend biscayThree() = New Object() {"english", "north", "skagerrak", "norwegian", "nAtlantic", "irish", "mAtlantic", "ncAtlantic", "mAtlantic", "eAtlantic", "cAtlantic",
@@ -91,7 +91,7 @@ Module threemoves
     ''' </summary>
     Friend sAtlanticThree() = New Object() {"guinea", "ivory", "grain", "santaMaria", "skeleton", "goodHope"}
     Friend santaMariaThree() = New Object() {"sAtlantic", "guinea", "ivory", "skeleton", "goodHope", "mozambique"}
-    Friend skeletonThree() = New Object() {"santaMaria", "sAtlantic", "guinea", "goodHope", "mozambique chanel", "formosa"}
+    Friend skeletonThree() = New Object() {"santaMaria", "sAtlantic", "guinea", "goodHope", "mozambique", "formosa"}
     Friend goodHopeThree() = New Object() {"skeleton", "santaMaria", "sAtlantic", "mozambique", "formosa", "eIndian"}
     Friend mozambiqueThree() = New Object() {"goodHope", "skeleton", "santaMaria", "formosa", "eIndian", "red", "sArabian"}
     Friend formosaThree() = New Object() {"mozambique", "goodHope", "skeleton", "eIndian", "red", "sArabian", "nArabian", "eMed"}

@@ -17,7 +17,7 @@ Module twoMoves
     ''' </summary>
     Friend serdyloskTwo() As String = New String() _
         {"verkuta", "ikonirsk", "syrgut", "inta", _
-        "berezona", "igram", "selekhard", "tara", "serdylosk"}
+        "berezova", "igram", "selekhard", "tara", "serdylosk"}
     Friend verkutaTwo() As String = New String() _
         {"serdylosk", "ikonirsk", "igram", "berezova", _
         "inta", "pechora", "ovdel", "pionersky", "serov", _
@@ -25,7 +25,7 @@ Module twoMoves
     Friend intaTwo() As String = New String() _
         {"verkuta", "berezova", "pechora", "naryanmar", _
         "voyvoz", "ovdel", "pionersky", "igram", _
-        "ikonirsk", "serdyloks", "inta"}
+        "ikonirsk", "serdylosk", "inta"}
     Friend pechoraTwo() As String = New String() _
         {"inta", "berezova", "ovdel", "voyvoz", "naryanmar", _
         "usinsk", "irayel", "truitskodechorska", "nyrob", _
@@ -51,23 +51,23 @@ Module twoMoves
         "inta", "ovdel"}
     Friend berezovaTwo() As String = New String() _
         {"verkuta", "inta", "pechora", "ovdel", _
-        "pionersky", "igram", "naryanmar", "vayvoz", "nyrob", _
+        "pionersky", "igram", "naryanmar", "voyvoz", "nyrob", _
         "ivdel", "tavia", "uray", "serov", "selekhard", _
         "ikonirsk", "serdylosk", "berezova"}
     Friend pionerskyTwo() As String = New String() _
         {"igram", "berezova", "ovdel", "ivdel", "tavia", _
         "uray", "serov", "inta", "pechora", "voyvoz", _
         "nyrob", "perm", "nizhniytagil", "turinsk", _
-        "nezhdurechensky", "tara", "selekhard", "ikonirsk", _
+        "mezhdurechensky", "tara", "selekhard", "ikonirsk", _
         "verkuta", "pionersky"}
     Friend igramTwo() As String = New String() _
         {"ikonirsk", "verkuta", "berezova", "pionersky", _
         "serov", "selekhard", "inta", "pechora", "ovdel", _
-        "ivdel", "tavia", "uray", "mezdhurechensky", _
-        "tara", "sygut", "serdylosk", "igram"}
+        "ivdel", "tavia", "uray", "mezhdurechensky", _
+        "tara", "syrgut", "serdylosk", "igram"}
     Friend ikonirskTwo() As String = New String() _
         {"serdylosk", "verkuta", "igram", "selekhard", _
-        "syrgut", "inta", "berezona", "pionersky", "serov", _
+        "syrgut", "inta", "berezova", "pionersky", "serov", _
         "tara", "ikonirsk"}
     Friend syrgutTwo() As String = New String() _
         {"serdylosk", "ikonirsk", "selekhard", "tara", _
@@ -85,10 +85,10 @@ Module twoMoves
     Friend taraTwo() As String = New String() _
         {"syrgut", "selekhard", "serov", "mezhdurechensky", _
         "omsk", "serdylosk", "ikonirsk", "igram", "pionersky", _
-        "uray", "turinsk", "kupeysky", "atabasar", "tara"}
+        "uray", "turinsk", "kupeysk", "atabasar", "tara"}
     Friend mezhdurechenskyTwo() As String = New String() _
         {"tara", "serov", "uray", "turinsk", "kupeysk", _
-        "omsk", "sygut", "selekhard", "igram", "pionersky", _
+        "omsk", "syrgut", "selekhard", "igram", "pionersky", _
         "tavia", "nizhniytagil", "revda", "sverdlovsk", "irbit", _
         "truitsk", "atabasar", "mezhdurechensky"}
     Friend omskTwo() As String = New String() _
@@ -102,7 +102,7 @@ Module twoMoves
         "bashkir", "atkas", "saryshagen", "kupeysk"}
     Friend atabasarTwo() As String = New String() _
         {"omsk", "kupeysk", "truitsk", "saryshagen", "tara", _
-        "mezdhurechensky", "turinsk", "irbit", "bashkir", _
+        "mezhdurechensky", "turinsk", "irbit", "bashkir", _
         "atkas", "chilli", "atabasar"}
     Friend truitskTwo() As String = New String() _
         {"kupeysk", "irbit", "bashkir", "atkas", _
@@ -120,7 +120,7 @@ Module twoMoves
         "tashkent", "atkas"}
     Friend chilliTwo() As String = New String() _
         {"atkas", "bayhonyr", "tashkent", "saryshagen", "atabasar", _
-        "truitsk", "bashkir", "magnitogorsk", "dzuasaly", _
+        "truitsk", "bashkir", "magnitogorsk", "dzusaly", _
         "kental", "samarkand", "osh", "chilli"}
     Friend bayhonyrTwo() As String = New String() _
         {"atkas", "magnitogorsk", "dzusaly", "kental", _
@@ -165,7 +165,7 @@ Module twoMoves
         "karshi", "kabul", "lahore", "jammu", "khorog"}
     Friend kashmirTwo() As String = New String() _
         {"khorog", "kush", "jammu", "osh", "samarkand", _
-        "ushanbe", "kulyab", "kabul", "lahore", _
+        "dushanbe", "kulyab", "kabul", "lahore", _
         "delhi", "kashmir"}
     Friend jammuTwo() As String = New String() _
         {"kashmir", "kush", "lahore", "delhi", "khorog", _
@@ -249,18 +249,18 @@ Module twoMoves
         "tavia", "nyrob"}
     Friend ivdelTwo() As String = New String() _
         {"pionersky", "ovdel", "nyrob", "perm", _
-        "nizhniytagil", "tavia", "serov", "igran", _
+        "nizhniytagil", "tavia", "serov", "igram", _
         "berezova", "pechora", "voyvoz", "truitskodechorska", _
         "ustkulom", "vereshchagin", "osa", "revda", _
         "turinsk", "uray", "ivdel"}
     Friend taviaTwo() As String = New String() _
         {"pionersky", "ivdel", "nizhniytagil", "turinsk", "uray", _
-        "serov", "igran", "berezova", "ovdel", "nyrob", _
+        "serov", "igram", "berezova", "ovdel", "nyrob", _
         "perm", "revda", "sverdlovsk", "irbit", "kupeysk", _
         "mezhdurechensky", "tavia"}
     Friend urayTwo() As String = New String() _
         {"serov", "tavia", "turinsk", "mezhdurechensky", _
-        "selekhard", "igran", "berezova", "ivdel", _
+        "selekhard", "igram", "berezova", "ivdel", _
         "nizhniytagil", "revda", "sverdlovsk", "irbit", _
         "kupeysk", "omsk", "tara", "pionersky", "uray"}
     ''' <summary>
@@ -275,7 +275,7 @@ Module twoMoves
         "truitsk", "atabasar", "omsk", "tara", "turinsk"}
     Friend kochevoTwo() As String = New String() _
         {"ustkulom", "kirov", "igra", "vereshchagin", "perm", _
-        "yarega", "koslan", "maturovo", "nizhniy", "vereshchargin", _
+        "yarega", "koslan", "maturovo", "nizhniy", "vereshchagin", _
         "osa", "nizhniytagil", "ivdel", "nyrob", _
         "truitskodechorska", "kazan", "ufa", "samara", "kochevo"}
     Friend permTwo() As String = New String() _
@@ -330,7 +330,7 @@ Module twoMoves
         "chilli", "bashkir"}
     Friend makatTwo() As String = New String() _
         {"ufa", "itil", "novyy", "orenburg", "zlatoust", _
-        "sverdlovsk", "revda", "osa", "ereshchagin", _
+        "sverdlovsk", "revda", "osa", "vereshchagin", _
         "samara", "sarai", "astrakhan", "nibitdag", _
         "muryiak", "orsk", "makat"}
     Friend orenburgTwo() As String = New String() _
@@ -421,7 +421,7 @@ Module twoMoves
 
     Friend nizhniyTwo() As String = New String() _
         {"maturovo", "vladimir", "alatyr", "kazan", "igra", "kirov", "yarega", "koslan", "vologda", "yaroslavi", _
-         "moscow", "kolomno", "tambov", "penza", "samara", "vereshchagin", "kochevo", "ustkulom", "kodechorska", _
+         "moscow", "kolomno", "tambov", "penza", "samara", "vereshchagin", "kochevo", "ustkulom", "truitskodechorska", _
          "kirov", "nizhniy"}
 
     Friend igraTwo() As String = New String() _
@@ -477,7 +477,7 @@ Module twoMoves
         {"astrakhan", "yelan", "krasnodar", "derbent", "itil", "sarai", "penza", "gryazi", "kramatorsk", "tana", "tblilisi", "baku", "kizlyar"}
 
     Friend krasnodarTwo() As String = New String() _
-        {"yelan", "kramatorsk", "tana", "tblilisi", "derbent", "kizlyar", "astrakhan", "saraipenza", "gryazi", "orel", _
+        {"yelan", "kramatorsk", "tana", "tblilisi", "derbent", "kizlyar", "astrakhan", "sarai", "penza", "gryazi", "orel", _
          "kharkov", "caffa", "trebizond", "mardin", "tabriz", "baku", "krasnodar"}
 
     Friend derbentTwo() As String = New String() _
@@ -505,7 +505,7 @@ Module twoMoves
         {"baku", "tabriz", "mosul", "sari", "derbent", "tblilisi", "mardin", "nineveh", "baghdad", "basra", "hamadan", "isfahan", "gasankuli", "rasht"}
 
     Friend mosulTwo() As String = New String() _
-        {"rasht", "tabriz", "ineveh", "baghdad", "basra", "hamadan", "sari", "baku", "tblilisi", "mardin", "dulgadir", "sis", "aleppo", "damascus", "sakaka", "riyadh", "shiraz", "isfahan", "gasankuli", "mosul"}
+        {"rasht", "tabriz", "nineveh", "baghdad", "basra", "hamadan", "sari", "baku", "tblilisi", "mardin", "dulgadir", "sis", "aleppo", "damascus", "sakaka", "riyadh", "shiraz", "isfahan", "gasankuli", "mosul"}
 
     Friend sariTwo() As String = New String() _
         {"rasht", "mosul", "hamadan", "isfahan", "gasankuli", "nibitdag", "mary", "herat", "tedzhen", _
@@ -661,7 +661,7 @@ Module twoMoves
         {"kairouan", "djelfa", "elgolea", "zwara", "ghat", "tunis", "kabylia", "elasnam", "mecheria", "timimoun", "berga", "illizi", "borjaomar"}
 
     Friend elgoleaTwo() As String = New String() _
-        {"djelfa", "mecheria", "timimoun", "berga", "borjaomar", "illizi", "kairouan", "jelfa", "elasnam", "mostaganem", "melila", "reggane", "elgolea"}
+        {"djelfa", "mecheria", "timimoun", "berga", "borjaomar", "illizi", "kairouan", "djelfa", "elasnam", "mostaganem", "melilla", "reggane", "elgolea"}
 
     Friend timimounTwo() As String = New String() _
         {"mecheria", "melilla", "reggane", "berga", "elgolea", "borjaomar", "djelfa", "elasnam", "mostaganem", "meknes", "rabitsal", "marrakesh", "zagora", "timimoun"}
@@ -775,7 +775,7 @@ Module twoMoves
 
     Friend pskovTwo() As String = New String() _
         {"novgorod", "teutonicOrder", "smolensk", "tver", "volochek", "podolsk", "moscow", "yaroslavi", "onega", "serdobol", "kotka", _
-         "saarema", "kaunus", "warsaw", "minsk", "tula", "pskov"}
+         "saarema", "kaunas", "warsaw", "minsk", "tula", "pskov"}
 
     Friend novgorodTwo() As String = New String() _
         {"kotka", "teutonicOrder", "pskov", "volochek", "serdobol", "tver", "moscow", "yaroslavi", "onega", "lendery", _
@@ -844,7 +844,7 @@ Module twoMoves
 
     Friend bryanskTwo() As String = New String() _
         {"tula", "orel", "kharkov", "kiev", "minsk", "raizan", "podolsk", "tver", "smolensk", "warsaw", "lvov", "moldavia", _
-         "cafa", "kramatorsk", "gryazi", "bryansk"}
+         "caffa", "kramatorsk", "gryazi", "bryansk"}
 
     Friend kharkovTwo() As String = New String() _
         {"orel", "bryansk", "kiev", "moldavia", "caffa", "kramatorsk", "gryazi", "tula", "minsk", "lvov", "bekesca", _
@@ -897,7 +897,7 @@ Module twoMoves
         "wallachia", "caffa", "kiev", "minsk", "kharkov", "wroclaw"}
 
     Friend kramatorskTwo() As String = New String() _
-        {"yelan", "gryazi", "orel", "kharkov", "caffa", "tana", "krasnodar", "riazan", _
+        {"yelan", "gryazi", "orel", "kharkov", "caffa", "tana", "krasnodar", "raizan", _
         "tula", "bryansk", "kiev", "moldavia", "tblilisi", "derbent", "astrakhan", _
         "sarai", "penza", "tambov", "kramatorsk"}
 
@@ -1033,7 +1033,7 @@ Module twoMoves
         "norbotten", "kiruna", "finnmark", "ramsdal", "trondelag", "oslo", "alwsborg", "norkoping", "vasternorrland"}
 
     Friend kopparbergTwo() As String = New String() _
-        {"vasternorrland", "nordland", "trondelag", "oslo", "alwsborg", "stockholm", "vasterbotten", "rons", _
+        {"vasternorrland", "nordland", "trondelag", "oslo", "alwsborg", "stockholm", "vasterbotten", "trons", _
          "ramsdal", "halland", "norkoping", "kopparberg"}
 
     Friend stockholmTwo() As String = New String() _
