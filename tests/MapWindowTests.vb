@@ -9,7 +9,7 @@ Public Class MapWindowTests
         Assert.Equal("Money: 200", sBar.Panels(0).Text)
         Assert.Equal("My Nation: Spain", sBar.Panels(1).Text)
         ' Every unit and ship of the map file stands in its place.
-        Assert.Equal(32, w.Panel1.Controls.OfType(Of Common.UnitBox)().Count())
+        Assert.Equal(35, w.Panel1.Controls.OfType(Of Common.UnitBox)().Count())
         Assert.Equal(3, Game.shipsOf(w, "frigate", "costaBrava").Single().number)
         w.Close()
         Dim refused As Xml.XmlDocument = Nothing
@@ -43,14 +43,18 @@ Public Class MapWindowTests
         Assert.False(Game.drop(w, frigates, "barents"))
         Assert.True(Game.drop(w, frigates, "aegean"))
         Assert.Equal("aegean", frigates.endCountry)
-        ' A ship of the line reaches three seas; its cargo goes with it.
-        Dim ship As Common.ShipBox = Game.shipsOf(w, "shipoftheline", "costaBrava").Single()
-        Dim soldier As New Common.UnitBox With {.unitType = "infantry"}
-        ship.shipCargo(0) = soldier
-        Assert.False(Game.drop(w, ship, "english"))
+        ' A merchantmen reaches three seas; the cargo that the map file gives it goes with it.
+        Dim ship As Common.ShipBox = Game.shipsOf(w, "merchantmen", "gibralter").Single()
+        Assert.False(Game.drop(w, ship, "aegean"))
         Assert.True(Game.drop(w, ship, "tyrrhenian"))
-        Assert.Equal("tyrrhenian", soldier.endCountry)
-        w.Close()
+        Assert.Equal({"infantry", "infantry", "general"}, ship.shipCargo.Select(Function(u) u.unitType))
+        Assert.All(ship.shipCargo, Sub(u) Assert.Equal("tyrrhenian", u.endCountry))
+        w.mnuNavalDone.PerformClick()
+        w.mnuUnstackDone.PerformClick()
+        Game.setField(w, "phase", "post")
+        w.post.PerformClick()
+        Dim moved As Xml.XmlNode = Game.storedTurn().SelectSingleNode("turn/sea[@name='tyrrhenian']/ship[@type='merchantmen']")
+        Assert.Equal({"infantry", "infantry", "1"}, {moved.Attributes("c1").Value, moved.Attributes("c2").Value, moved.Attributes("c3").Value})
     End Sub
 
     <Fact>

@@ -72,6 +72,10 @@ Partial Public Class Form1
         Dim shipNames As String() = {"shipoftheline", "frigate", "merchantmen"}
         Dim pBox As PictureBox() = {shipoftheline, frigate, merchantmen}
         Dim label As Object() = {units.shipofthelinelbl, units.frigatelbl, units.merchantmenlbl}
+        Dim landNames As String() = {"calvary", "artillery", "general", "infantry", "knight"}
+        Dim landBox As PictureBox() = {calvary, artillery, general, infantry, knight}
+        Dim cargoLeft As Integer() = {0, 35, 0}
+        Dim cargoTop As Integer() = {0, 0, 30}
         Dim placed(Common.Names.snames.GetUpperBound(0)) As Integer
         Dim xShip As Xml.XmlNode
         Dim draw As Graphics = Graphics.FromImage(Common.Common.unitMap)
@@ -104,6 +108,39 @@ Partial Public Class Form1
                 u.AllowDrop = True
             End If
             AddHandler u.MouseDown, AddressOf myShipHandler_DragStart
+            ' A laden ship's cargo as the turn file writes it: c1 the type in slot 0; c2 a second
+            ' infantry on a merchantmen, else the general's count; c3 the general's count. Each unit
+            ' boards as in the land move phase and is drawn where a naval move puts its slot.
+            For s As Integer = 0 To 2
+                Dim c As Xml.XmlAttribute = xShip.Attributes("c" & (s + 1))
+                If c IsNot Nothing AndAlso c.Value <> "" Then
+                    Dim cargo As New Common.UnitBox
+                    cargo.owner = u.owner
+                    cargo.number = 1
+                    If s = 0 Then
+                        cargo.unitType = c.Value
+                    ElseIf s = 1 AndAlso u.unitType = "merchantmen" Then
+                        cargo.unitType = "infantry"
+                    Else
+                        cargo.unitType = "general" : cargo.number = Integer.Parse(c.Value)
+                    End If
+                    Select Case cargo.unitType
+                        Case "infantry" : u.infantry += 1
+                        Case "calvary" : u.calvary = 1
+                        Case "knight" : u.knight = 1
+                        Case "artillery" : u.artillery = 1
+                        Case "general" : u.general = cargo.number
+                    End Select
+                    cargo.startCountry = u.startCountry : cargo.endCountry = u.startCountry
+                    cargo.ship = u : cargo.shipname = u.Name : cargo.cargoPosition = s
+                    cargo.Name = nextName(cargo.unitType)
+                    u.shipCargo(s) = cargo
+                    Dim l As Integer = Array.IndexOf(landNames, cargo.unitType)
+                    placeUnit(cargo, cargo.owner, landBox(l), l, New Point(u.Left + cargoLeft(s), u.Top + 60 + cargoTop(s)), 0, draw)
+                    paintLandUnits(cargo, cargo.number)
+                    AddHandler cargo.MouseDown, AddressOf myUnitHandler_DragStart
+                End If
+            Next
         Next
         draw.Dispose()
     End Sub
