@@ -41,9 +41,10 @@ Partial Public Class Form1
         unit.Image = b
     End Sub
 
+    ' The land unit outlines come first in unitRegions, in this order.
+    Dim landShapes As String() = {"calvary", "artillery", "general", "infantry", "knight"}
+
     Private Sub createLandUnits1() 'gets called when loading game: a UnitBox for every land unit of the map file.
-        Dim unitNames As String() = {"calvary", "artillery", "general", "infantry", "knight"}
-        Dim pBox As PictureBox() = {calvary, artillery, general, infantry, knight}
         Dim placed(Common.Names.pnames.GetUpperBound(0)) As Integer
         Dim xUnit As Xml.XmlNode
         ' unitMap is black but where a unit stands, which is filled in its owner's colour.
@@ -58,9 +59,9 @@ Partial Public Class Form1
             u.startCountry = xUnit.Attributes("location").Value
             u.endCountry = u.startCountry
             u.Name = nextName(u.unitType)
-            Dim i As Integer = Array.IndexOf(unitNames, u.unitType)
+            Dim i As Integer = Array.IndexOf(landShapes, u.unitType)
             Dim k As Integer = Array.IndexOf(Common.Names.pnames, u.startCountry)
-            placeUnit(u, u.owner, pBox(i), i, labelPoint(k, tInfo(k).xLabelCoord, tInfo(k).yLabelCoord), placed(k), draw)
+            placeUnit(u, u.owner, i, labelPoint(k, tInfo(k).xLabelCoord, tInfo(k).yLabelCoord), placed(k), draw)
             paintLandUnits(u, u.number)
             placed(k) += 1
             AddHandler u.MouseDown, AddressOf myUnitHandler_DragStart
@@ -72,8 +73,6 @@ Partial Public Class Form1
         Dim shipNames As String() = {"shipoftheline", "frigate", "merchantmen"}
         Dim pBox As PictureBox() = {shipoftheline, frigate, merchantmen}
         Dim label As Object() = {units.shipofthelinelbl, units.frigatelbl, units.merchantmenlbl}
-        Dim landNames As String() = {"calvary", "artillery", "general", "infantry", "knight"}
-        Dim landBox As PictureBox() = {calvary, artillery, general, infantry, knight}
         Dim cargoLeft As Integer() = {0, 35, 0}
         Dim cargoTop As Integer() = {0, 0, 30}
         Dim placed(Common.Names.snames.GetUpperBound(0)) As Integer
@@ -90,7 +89,7 @@ Partial Public Class Form1
             Dim i As Integer = Array.IndexOf(shipNames, u.unitType)
             Dim k As Integer = Array.IndexOf(Common.Names.snames, u.startCountry)
             ' Ship outlines follow the five land unit outlines in unitRegions.
-            placeUnit(u, u.owner, pBox(i), i + 5, labelPoint(k + Common.Names.pnames.Length, xseaCoords(k), yseaCoords(k)), placed(k), draw)
+            placeUnit(u, u.owner, i + 5, labelPoint(k + Common.Names.pnames.Length, xseaCoords(k), yseaCoords(k)), placed(k), draw)
             placed(k) += 1
             u.endx = u.Left
             u.endy = u.Top
@@ -135,8 +134,7 @@ Partial Public Class Form1
                     cargo.ship = u : cargo.shipname = u.Name : cargo.cargoPosition = s
                     cargo.Name = nextName(cargo.unitType)
                     u.shipCargo(s) = cargo
-                    Dim l As Integer = Array.IndexOf(landNames, cargo.unitType)
-                    placeUnit(cargo, cargo.owner, landBox(l), l, New Point(u.Left + cargoLeft(s), u.Top + 60 + cargoTop(s)), 0, draw)
+                    placeUnit(cargo, cargo.owner, Array.IndexOf(landShapes, cargo.unitType), New Point(u.Left + cargoLeft(s), u.Top + 60 + cargoTop(s)), 0, draw)
                     paintLandUnits(cargo, cargo.number)
                     AddHandler cargo.MouseDown, AddressOf myUnitHandler_DragStart
                 End If
@@ -149,11 +147,10 @@ Partial Public Class Form1
     ''' Puts a unit or ship on the map above its region's label, beside the ones already placed there,
     ''' in its owner's colour and shaped by unitRegions(shape), and marks it on unitMap.
     ''' </summary>
-    Private Sub placeUnit(ByVal u As PictureBox, ByVal owner As String, ByVal picture As PictureBox, ByVal shape As Integer, ByVal at As Point, ByVal placed As Integer, ByVal draw As Graphics)
+    Private Sub placeUnit(ByVal u As PictureBox, ByVal owner As String, ByVal shape As Integer, ByVal at As Point, ByVal placed As Integer, ByVal draw As Graphics)
         Dim cIndex As Integer = Array.IndexOf(countryColors.nNames, owner)
         Dim ownerColor As Color = Color.FromArgb(countryColors.nColors(cIndex)(0), countryColors.nColors(cIndex)(1), countryColors.nColors(cIndex)(2))
         Me.Panel1.Controls.Add(u)
-        u.Image = picture.Image
         u.Size = regions.unitRegions(shape).GetBounds().Size.ToSize()
         u.Region = New Region(regions.unitRegions(shape))
         u.Left = at.X + placed * 20
@@ -171,23 +168,16 @@ Partial Public Class Form1
         ' Sea zones are stored after the land territories in regions.POI. With pnames upper bound
         ' 39, sea zone 0 is POI(40).
         Dim k2 As Integer = k + Common.Names.pnames.GetUpperBound(0) + 1
-        Dim x As Integer = xseaCoords(k)
-        Dim y As Integer = yseaCoords(k)
+        ' A coordinate of 0 or less means no stored position, so the label goes at the
+        ' bounding-box centre, 25px left. With lowestX 100 and largestX 161, 100 + 30.5 - 25 gives
+        ' 105.5, which rounds to 106 in the Integer.
+        Dim at As Point = labelPoint(k2, xseaCoords(k), yseaCoords(k))
         Dim letterAnchor As New SolidBrush(Color.Black)
         Dim draw As Graphics 'allows us to fill terrs with continent
         Dim f As New Font(Font, FontStyle.Bold)
         draw = Graphics.FromImage(map.Image)
 
-        ' A coordinate of 0 or less means no stored position, so the label goes at the
-        ' bounding-box centre, 25px left. With lowestX 100 and largestX 161, 100 + 30.5 - 25 gives
-        ' 105.5, which rounds to 106 in the Integer.
-        If x <= 0 Then
-            x = regions.POI(k2).lowestX + ((regions.POI(k2).largestX - regions.POI(k2).lowestX) / 2) - 25
-        End If
-        If y <= 0 Then
-            y = regions.POI(k2).lowestY + ((regions.POI(k2).largestY - regions.POI(k2).lowestY) / 2)
-        End If
-        draw.DrawString(sealabel(k), f, letterAnchor, x, y)
+        draw.DrawString(sealabel(k), f, letterAnchor, at.X, at.Y)
         draw.Dispose()
     End Sub
 
@@ -199,20 +189,15 @@ Partial Public Class Form1
         Dim letterAnchor As New SolidBrush(Color.Black)
         Dim yellowColor As New SolidBrush(Color.Yellow)
         Dim whiteColor As New SolidBrush(Color.White)
-        Dim x As Integer = tInfo(k).xLabelCoord
-        Dim y As Integer = tInfo(k).yLabelCoord
+        Dim at As Point = labelPoint(k, tInfo(k).xLabelCoord, tInfo(k).yLabelCoord)
+        Dim x As Integer = at.X
+        Dim y As Integer = at.Y
         Dim draw As Graphics 'allows us to fill terrs with continent
         Dim f As New Font(Font, FontStyle.Bold)
         draw = Graphics.FromImage(map.Image)
         ' owner is looked up in nNames, and nColors must follow the same order, each entry being
         ' an RGB triple.
         Dim colorIndex As Integer = Array.IndexOf(countryColors.nNames, tInfo(k).owner)
-        If x <= 0 Then
-            x = regions.POI(k).lowestX + ((regions.POI(k).largestX - regions.POI(k).lowestX) / 2) - 25
-        End If
-        If y <= 0 Then
-            y = regions.POI(k).lowestY + ((regions.POI(k).largestY - regions.POI(k).lowestY) / 2)
-        End If
         ' When inc is False the territory is whitened and only a 20x12 owner swatch is drawn.
         ' Otherwise the whole region is filled with the owner colour.
         If tInfo(k).inc = False Then
@@ -263,7 +248,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Where a region's label goes: its stored x, y, or where one is 0 or less, the middle of its box
-    ''' in POI(k), 25px left, as labelTerritories and labelSea place it.
+    ''' in POI(k), 25px left.
     ''' </summary>
     Private Function labelPoint(ByVal k As Integer, ByVal x As Integer, ByVal y As Integer) As Point
         If x <= 0 Then
