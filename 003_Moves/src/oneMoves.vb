@@ -78,7 +78,7 @@ Module oneMoves
     Friend nyrobOne() As String = {"ovdel", "voyvoz", "truitskodechorska", "ustkulom", "perm", "ivdel", "nyrob"}
     Friend ivdelOne() As String = {"pionersky", "ovdel", "nyrob", "perm", "nizhniytagil", "tavia", "ivdel"}
     Friend taviaOne() As String = {"pionersky", "ivdel", "nizhniytagil", "turinsk", "uray", "tavia"}
-    Friend urayOne() As String = {"serov", "tavia", "turinsk", "mezhdurechensky", "uray"}
+    Friend urayOne() As String = {"serov", "tavia", "turinsk", "mezhdurechensky", "pionersky", "uray"}
     ''' <summary>
     ''' At 9 entries, this array ties with sakakaOne and melillaOne as the longest in the module,
     ''' giving 8 neighbours plus itself. Anything that sizes a neighbour buffer by hand needs at
@@ -165,7 +165,7 @@ Module oneMoves
 
     Friend sakakaOne() As String = {"baghdad", "damascus", "jerusalem", "maan", "khairbar", "jabrin", "riyadh", "basra", "sakaka"}
     Friend riyadhOne() As String = {"basra", "sakaka", "jabrin", "qutif", "riyadh"}
-    Friend khairbarOne() As String = {"sakaka", "maan", "yenbo", "hamda", "abaili", "jebeldhanna", "jabrin", "khairbar"}
+    Friend khairbarOne() As String = {"sakaka", "maan", "yenbo", "hamda", "abaili", "jebeldhanna", "jabrin", "mecca", "khairbar"}
     Friend jabrinOne() As String = {"riyadh", "sakaka", "khairbar", "jebeldhanna", "qutif", "jabrin"}
     Friend qutifOne() As String = {"riyadh", "jabrin", "jebeldhanna", "qutif"}
     Friend jebeldhannaOne() As String = {"qutif", "jabrin", "khairbar", "abaili", "oman", "sharjah", "jebeldhanna"}
@@ -174,7 +174,7 @@ Module oneMoves
     Friend hamdaOne() As String = {"khairbar", "yenbo", "mecca", "abaili", "hamda"}
     Friend omanOne() As String = {"sharjah", "jebeldhanna", "abaili", "oman"}
     Friend sisOne() As String = {"kayseri", "konya", "aleppo", "nineveh", "dulgadir", "sis"}
-    Friend aleppoOne() As String = {"nineveh", "sis", "damascus", "baghdad", "aleppo"}
+    Friend aleppoOne() As String = {"nineveh", "sis", "damascus", "baghdad", "jerusalem", "aleppo"}
     Friend damascusOne() As String = {"aleppo", "jerusalem", "sakaka", "baghdad", "damascus"}
     Friend jerusalemOne() As String = {"aleppo", "alexandria", "maan", "sakaka", "damascus", "jerusalem"}
     Friend maanOne() As String = {"sakaka", "jerusalem", "alexandria", "yenbo", "khairbar", "maan"}
@@ -265,7 +265,7 @@ Module oneMoves
     Friend tangierOne() As String = {"meknes", "rabitsal", "seville", "tangier"}
 
     Friend orelOne() As String = {"tula", "bryansk", "kharkov", "kramatorsk", "gryazi", "raizan", "orel"}
-    Friend tulaOne() As String = {"tver", "smolensk", "bryansk", "orel", "raizan", "podolsk", "minsk", "tula"}
+    Friend tulaOne() As String = {"tver", "smolensk", "bryansk", "orel", "raizan", "podolsk", "minsk", "warsaw", "tula"}
     Friend bryanskOne() As String = {"tula", "orel", "kharkov", "kiev", "minsk", "bryansk"}
     Friend kharkovOne() As String = {"orel", "bryansk", "kiev", "moldavia", "caffa", "kramatorsk", "kharkov"}
     Friend moldaviaOne() As String = {"caffa", "kharkov", "kiev", "lvov", "wroclaw", "bekesca", "wallachia", "moldavia"}
@@ -406,7 +406,7 @@ Module oneMoves
     ''' the home territory would give belfast.
     ''' </summary>
     Friend highlandsOne() As String = {"edinburgh", "highlands", "belfast"}
-    Friend belfastOne() As String = {"dublin", "edinburgh", "belfast"}
+    Friend belfastOne() As String = {"dublin", "edinburgh", "highlands", "belfast"}
     Friend dublinOne() As String = {"belfast", "dublin"}
     ''' <summary>
     ''' Crete, gotland, palma, canaryislands and madiera each hold a single entry, their own name,
