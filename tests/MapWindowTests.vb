@@ -25,9 +25,18 @@ Public Class MapWindowTests
         Game.pointAt(w, french.Left + 5, french.Top + 5)
         Game.invoke(w, "myToolTip_Hover", w.map, Nothing)
         Assert.Equal("Unit: France", sBar.Panels(2).Text)
+        ' Independent is the last nation of the colour table.
+        Dim independent As Common.UnitBox = Game.unitsOf(w, "infantry", "meknes").Single()
+        Game.pointAt(w, independent.Left + 5, independent.Top + 5)
+        Game.invoke(w, "myToolTip_Hover", w.map, Nothing)
+        Assert.Equal("Unit: Independent", sBar.Panels(2).Text)
         Game.pointAt(w, "seville")
         Game.invoke(w, "myToolTip_Hover", w.map, Nothing)
         Assert.Equal("Territory: Spain", sBar.Panels(2).Text)
+        ' The last land region is a territory, not a sea.
+        Game.pointAt(w, "gundvan")
+        Game.invoke(w, "myToolTip_Hover", w.map, Nothing)
+        Assert.Equal("Territory: Independent", sBar.Panels(2).Text)
         Game.pointAt(w, "costaBrava")
         Game.invoke(w, "myToolTip_Hover", w.map, Nothing)
         Assert.Equal("", sBar.Panels(2).Text)
@@ -141,6 +150,9 @@ Public Class MapWindowTests
         Game.click(w, "toledo")
         Assert.True(buyunits.btnPurchase.Enabled)
         Assert.Equal(2, Game.unitsOf(w, "infantry", "toledo").Single().number)
+        buyunits.udInfantry.Value = 1
+        buyunits.btnPurchase.PerformClick()
+        Game.click(w, "seville")
         buyunits.udPort.Value = 1
         buyunits.btnPurchase.PerformClick()
         Game.click(w, "cordoba")
@@ -154,6 +166,12 @@ Public Class MapWindowTests
         Assert.False(buyships.btnPurchase.Enabled)
         Game.click(w, "costaBrava")
         Assert.Equal(2, Game.shipsOf(w, "frigate", "costaBrava").Count)
+        buyships.udFrigate.Value = 1
+        buyships.btnPurchase.PerformClick()
+        Game.click(w, "gibralter")
+        ' Units and ships bought on separate clicks still get names of their own.
+        Dim names As IEnumerable(Of String) = w.Panel1.Controls.Cast(Of Control)().Select(Function(c) c.Name)
+        Assert.Equal(names.Count(), names.Distinct().Count())
         w.mnuBuySeaDone.PerformClick()
         Dim money As Integer = buy.rs
         Game.click(w, "cordoba")

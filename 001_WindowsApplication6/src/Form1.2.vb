@@ -34,7 +34,7 @@ Partial Public Class Form1
                 Dim nFound As Boolean = False
                 Dim cnt As Integer = 0
 
-                While Not nFound AndAlso cnt < countryColors.nColors.GetUpperBound(0)
+                While Not nFound AndAlso cnt <= countryColors.nColors.GetUpperBound(0)
                     If countryColors.nColors(cnt)(0) = currPix.R AndAlso _
                     countryColors.nColors(cnt)(1) = currPix.G AndAlso _
                     countryColors.nColors(cnt)(2) = currPix.B Then
@@ -66,7 +66,7 @@ Partial Public Class Form1
 
                     'If the mouse is hovering over a sea territory, just
                     '  clear the text. Otherwise show who owns it.
-                    If ((currTerr.B * 256) + currTerr.R) <= regions.territoryRegions.GetUpperBound(0) Then
+                    If ((currTerr.B * 256) + currTerr.R) <= regions.territoryRegions.GetUpperBound(0) + 1 Then
                         ' Territory name gives its index in pnames, which gives the owner in
                         ' tInfo, whose index in nNames picks the display name.
                         sBar.Panels(2).Text = "Territory: " & countryColors.dispNames(Array.IndexOf(countryColors.nNames, tInfo(Array.IndexOf(Common.Names.pnames, geoTerrName)).owner))

@@ -111,6 +111,7 @@ Partial Public Class Form1
                                         Else
                                             g.DrawString("0", font1, brush, label(i)(0), label(i)(1))
                                         End If
+                                        g.Dispose()
                                         u.Region = New Region(regions.unitRegions(i))
                                         u.Visible = True
                                         u.BringToFront()
@@ -138,6 +139,8 @@ Partial Public Class Form1
                                     values(i) = 0
                                     i += 1
                                 End While
+                                calvaryCounter = counter(0) : artilleryCounter = counter(1) : generalCounter = counter(2) : infantryCounter = counter(3) : knightCounter = counter(4)
+                                font1.Dispose() : font2.Dispose() : brush.Dispose()
                                 ' Only one port per territory. A bought port is ignored if the
                                 ' territory already has one.
                                 If (buyunits.udPort.Value <> 0) Then
@@ -323,6 +326,7 @@ Partial Public Class Form1
                                         Dim g As Graphics
                                         g = Graphics.FromImage(bmp)
                                         g.DrawString(values(i2).ToString(), font1, brush, label(i2)(0), label(i2)(1))
+                                        g.Dispose()
                                         ' unitRegions holds the five land unit shapes at 0 to 4,
                                         ' then the ship shapes, so ships start at offset 5.
                                         u.Region = New Region(regions.unitRegions(i2 + 5))
@@ -361,6 +365,8 @@ Partial Public Class Form1
                                     values(i2) = 0
                                     i2 += 1
                                 End While
+                                shipofthelineCounter = counter(0) : frigateCounter = counter(1) : merchantmenCounter = counter(2)
+                                font1.Dispose() : brush.Dispose()
                                 buy.purchase = True
                                 With buyships
                                     .btnPurchase.Enabled = True

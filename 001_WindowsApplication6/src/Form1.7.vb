@@ -140,8 +140,10 @@ Partial Public Class Form1
                                 ng.DrawString("1", theFont, brush, labels(i)(0), labels(i)(1))
                                 sender.image = shipimage
                                 newSplit.Image = newShip
+                                g.Dispose() : ng.Dispose()
                             End If
                         Next
+                        theFont.Dispose() : brush.Dispose()
                         newSplit.Visible = True
                         newSplit.BringToFront()
                         newSplit.Region = sender.region

@@ -11,6 +11,9 @@ Partial Public Class Form1
 
 #Region "Units"
 
+    ' One tooltip holds the exact count of every stack of 100 or more.
+    Dim tip As New ToolTip()
+
     Private Sub paintLandUnits(ByRef unit As Common.UnitBox, ByVal number As Integer) 'gets called when loading game.
         Dim largeSizeFont As New Font("Times New Roman", 8, FontStyle.Bold)
         Dim smallSizeFont As New Font("Times New Roman", 6, FontStyle.Bold)
@@ -35,10 +38,10 @@ Partial Public Class Form1
             e.DrawString(number.ToString(), smallSizeFont, letterAnchor, lUnits(index)(umover) - 1, lUnits(index)(gover))
         Else
             e.DrawString("#", largeSizeFont, letterAnchor, lUnits(index)(umover) - 1, lUnits(index)(gover))
-            Dim tip As New ToolTip()
             tip.SetToolTip(unit, number.ToString())
         End If
         unit.Image = b
+        e.Dispose() : largeSizeFont.Dispose() : smallSizeFont.Dispose() : letterAnchor.Dispose()
     End Sub
 
     ' The land unit outlines come first in unitRegions, in this order.

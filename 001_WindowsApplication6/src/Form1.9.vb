@@ -377,6 +377,9 @@ Partial Public Class Form1
         If Not (econ Is Nothing) Then
             econ.Close()
         End If
+        If Not (pCity Is Nothing) Then
+            pCity.Close()
+        End If
         If Not (buyunits Is Nothing) Then
             buyunits.Close()
         End If
