@@ -85,8 +85,6 @@ Partial Public Class Form1
                                 pBox = New PictureBox(4) {calvary, artillery, general, infantry, knight}
                                 Dim label As Object()
                                 label = New Object(4) {units.calvarylbl, units.artillerylbl, units.generallbl, units.infantrylbl, units.knightlbl}
-                                Dim counter As Object()
-                                counter = New Object(4) {calvaryCounter, artilleryCounter, generalCounter, infantryCounter, knightCounter}
                                 Dim i As Integer = 0
                                 While i <= types.GetUpperBound(0)
                                     If (values(i) <> 0) Then
@@ -118,8 +116,7 @@ Partial Public Class Form1
                                         u.Image = bmp
                                         u.Left = Me.MousePosition.X - Me.DesktopBounds.Left - 16
                                         u.Top = Me.MousePosition.Y - Me.DesktopBounds.Top - 195
-                                        u.Name = types(i) & counter(i)
-                                        counter(i) += 1
+                                        u.Name = nextName(types(i))
                                         Dim cIndex As Integer
                                         cIndex = Array.IndexOf(countryColors.nNames, FORMREF.nation)
                                         u.BackColor = Color.FromArgb(countryColors.nColors(cIndex)(0), countryColors.nColors(cIndex)(1), countryColors.nColors(cIndex)(2))
@@ -139,7 +136,6 @@ Partial Public Class Form1
                                     values(i) = 0
                                     i += 1
                                 End While
-                                calvaryCounter = counter(0) : artilleryCounter = counter(1) : generalCounter = counter(2) : infantryCounter = counter(3) : knightCounter = counter(4)
                                 font1.Dispose() : font2.Dispose() : brush.Dispose()
                                 ' Only one port per territory. A bought port is ignored if the
                                 ' territory already has one.
@@ -312,8 +308,6 @@ Partial Public Class Form1
                                 pBox = New PictureBox(2) {shipoftheline, frigate, merchantmen}
                                 Dim label As Object()
                                 label = New Object(2) {units.shipofthelinelbl, units.frigatelbl, units.merchantmenlbl}
-                                Dim counter As Object()
-                                counter = New Object(2) {shipofthelineCounter, frigateCounter, merchantmenCounter}
                                 Dim i2 As Integer = 0
                                 While i2 <= types.GetUpperBound(0)
                                     If (values(i2) <> 0) Then
@@ -340,8 +334,7 @@ Partial Public Class Form1
                                         ' where it was placed.
                                         u.endx = u.Left
                                         u.endy = u.Top
-                                        u.Name = types(i2) & counter(i2)
-                                        counter(i2) += 1
+                                        u.Name = nextName(types(i2))
                                         Dim cIndex As Integer
                                         cIndex = Array.IndexOf(countryColors.nNames, FORMREF.nation)
                                         u.BackColor = Color.FromArgb(countryColors.nColors(cIndex)(0), countryColors.nColors(cIndex)(1), countryColors.nColors(cIndex)(2))
@@ -365,7 +358,6 @@ Partial Public Class Form1
                                     values(i2) = 0
                                     i2 += 1
                                 End While
-                                shipofthelineCounter = counter(0) : frigateCounter = counter(1) : merchantmenCounter = counter(2)
                                 font1.Dispose() : brush.Dispose()
                                 buy.purchase = True
                                 With buyships
