@@ -1,9 +1,3 @@
-Imports Common.Order
-Imports Common.UnitBox
-Imports Common.Territory
-Imports Common.MovesTerritory
-Imports Common.BackendDatabase
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
     Dim gift As gifts
