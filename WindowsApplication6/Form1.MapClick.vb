@@ -21,7 +21,7 @@ Partial Public Class Form1
                 Dim fort As Boolean = Me.tInfo(tIndex).fort > 0
                 Dim res As Integer = Me.tInfo(tIndex).resources
                 Dim ecDev As Boolean = Me.tInfo(tIndex).econDev
-                Dim core As String = Me.tInfo(Array.IndexOf(Names.pnames, territoryName)).core
+                Dim core As String = Me.tInfo(tIndex).core
                 Dim limit As Boolean
                 ' Each phase acts only while its dialog is open. If the dialog has been closed,
                 ' the click reopens a new dialog instead of acting on the territory.
@@ -114,8 +114,8 @@ Partial Public Class Form1
                                         u.Visible = True
                                         u.BringToFront()
                                         u.Image = bmp
-                                        u.Left = Me.MousePosition.X - Me.DesktopBounds.Left - 16
-                                        u.Top = Me.MousePosition.Y - Me.DesktopBounds.Top - 195
+                                        u.Left = MousePosition.X - Me.DesktopBounds.Left - 16
+                                        u.Top = MousePosition.Y - Me.DesktopBounds.Top - 195
                                         u.Name = nextName(types(i))
                                         Dim cIndex As Integer
                                         cIndex = Array.IndexOf(countryColors.nNames, FORMREF.nation)
@@ -124,7 +124,7 @@ Partial Public Class Form1
                                         u.owner = FORMREF.nation
                                         u.unitType = types(i)
                                         If u.unitType <> "general" Then
-                                            u.number = Integer.Parse(values(i))
+                                            u.number = values(i)
                                         Else
                                             u.number = 0
                                         End If
@@ -327,8 +327,8 @@ Partial Public Class Form1
                                         u.Visible = True
                                         u.BringToFront()
                                         u.Image = bmp
-                                        u.Left = Me.MousePosition.X - Me.DesktopBounds.Left - 16
-                                        u.Top = Me.MousePosition.Y - Me.DesktopBounds.Top - 195
+                                        u.Left = MousePosition.X - Me.DesktopBounds.Left - 16
+                                        u.Top = MousePosition.Y - Me.DesktopBounds.Top - 195
                                         ' The starting position is stored as the ship's end
                                         ' position, so a ship that has not been moved reports
                                         ' where it was placed.
@@ -340,7 +340,7 @@ Partial Public Class Form1
                                         u.BackColor = Color.FromArgb(countryColors.nColors(cIndex)(0), countryColors.nColors(cIndex)(1), countryColors.nColors(cIndex)(2))
                                         u.endCountry = territoryName
                                         u.owner = FORMREF.nation
-                                        u.number = Integer.Parse(values(i2))
+                                        u.number = values(i2)
                                         u.unitType = types(i2)
                                         u.build = 1
                                         ' Only merchantmen and ships of the line get drop

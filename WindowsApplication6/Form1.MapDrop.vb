@@ -13,10 +13,9 @@ Partial Public Class Form1
     ''' drops leave it unchanged.
     ''' </summary>
     Private Sub myTerritoryHandler_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
-        Dim refMap As Bitmap = referenceMap
         Dim pixel As Color
         Dim myColor As String
-        pixel = refMap.GetPixel(MousePosition.X - map.Left - Me.DesktopBounds.Left, MousePosition.Y - map.Top - Me.DesktopBounds.Top - 175)
+        pixel = referenceMap.GetPixel(MousePosition.X - map.Left - Me.DesktopBounds.Left, MousePosition.Y - map.Top - Me.DesktopBounds.Top - 175)
         ' The territory key comes only from the red and blue channels, with green ignored: R=10
         ' and B=2 give index 10 + 2*256 = 522.
         myColor = terr(pixel.R + (pixel.B * 256))
@@ -29,7 +28,7 @@ Partial Public Class Form1
                         e.Effect = DragDropEffects.None
                         dragging.Left = MousePosition.X - Me.DesktopBounds.Left - 16
                         dragging.Top = MousePosition.Y - Me.DesktopBounds.Top - 195
-                        dragging.endcountry = terr(pixel.R + (pixel.B * 256))
+                        dragging.endcountry = myColor
                         dragging.beachland = 0
                         dragging = 0
                     End If
@@ -97,7 +96,7 @@ Partial Public Class Form1
                             e.Effect = DragDropEffects.None
                             dragging.Left = MousePosition.X - Me.DesktopBounds.Left - 16
                             dragging.Top = MousePosition.Y - Me.DesktopBounds.Top - 195
-                            dragging.endcountry = terr(pixel.R + (pixel.B * 256))
+                            dragging.endcountry = myColor
                             dragging.beachland = 0
                             dragging = 0
                         End If

@@ -17,17 +17,12 @@ Partial Public Class Form1
         Dim tShip As ShipBox
         Dim sunits As Xml.XmlNode
         Dim ships As Xml.XmlNode
-        Dim num As Integer
-        Dim size As String
         Dim i As Integer
         Dim newactive As Xml.XmlElement
-        Dim x As Xml.XmlElement
         Dim ns As Xml.XmlElement
-        Dim newfleet As Xml.XmlElement
         Dim nunitType As Xml.XmlElement
         Dim nsType As Xml.XmlElement
         Dim nboatType As Xml.XmlElement
-        Dim nItem As Xml.XmlElement
         Dim nCity As Xml.XmlElement
         Dim nDev As Xml.XmlElement
         Dim nInc As Xml.XmlElement
@@ -41,18 +36,15 @@ Partial Public Class Form1
         nElem.SetAttribute("nation", nation)
         nElem.SetAttribute("turn", turn)
         nElem.SetAttribute("rs", rs)
-        Dim vers As String
         ' The client's assembly version goes with the turn so the server can tell which build
         ' produced it.
-        vers = Reflection.Assembly.GetExecutingAssembly.GetName.Version.ToString
-        nElem.SetAttribute("vers", vers)
+        nElem.SetAttribute("vers", Reflection.Assembly.GetExecutingAssembly.GetName.Version.ToString)
         doc.DocumentElement.AppendChild(nElem)
         ' Walks every control on the form in tab order, nested ones included, so each unit and
         ' ship box is visited once.
         tControl = GetNextControl(Me, True)
         While Not (tControl Is Nothing)
             Dim tsunit As Xml.XmlNode
-            num = 0
             If TypeOf tControl Is UnitBox Then
                 tUnit = tControl
                 If tUnit.owner = nation Then
@@ -204,32 +196,30 @@ Partial Public Class Form1
         ' Each territory can add up to five elements, written in the order buildcity, econ, inc,
         ' giftTerritory, port.
         For i = 0 To tInfo.GetUpperBound(0)
-            Dim n As Integer
-            n = i
-            If tInfo(n).buyCity Then
+            If tInfo(i).buyCity Then
                 nCity = doc.CreateElement("buildcity")
-                nCity.SetAttribute("name", tInfo(n).name)
+                nCity.SetAttribute("name", tInfo(i).name)
                 doc.DocumentElement.AppendChild(nCity)
             End If
-            If tInfo(n).econDev Then
+            If tInfo(i).econDev Then
                 nDev = doc.CreateElement("econ")
-                nDev.SetAttribute("name", tInfo(n).name)
+                nDev.SetAttribute("name", tInfo(i).name)
                 doc.DocumentElement.AppendChild(nDev)
             End If
-            If tInfo(n).newInc Then
+            If tInfo(i).newInc Then
                 nInc = doc.CreateElement("inc")
-                nInc.SetAttribute("name", tInfo(n).name)
+                nInc.SetAttribute("name", tInfo(i).name)
                 doc.DocumentElement.AppendChild(nInc)
             End If
-            If Not tInfo(n).giftTo Is Nothing Then
+            If Not tInfo(i).giftTo Is Nothing Then
                 ngift = doc.CreateElement("giftTerritory")
-                ngift.SetAttribute("to", tInfo(n).giftTo)
-                ngift.SetAttribute("name", tInfo(n).name)
+                ngift.SetAttribute("to", tInfo(i).giftTo)
+                ngift.SetAttribute("name", tInfo(i).name)
                 doc.DocumentElement.AppendChild(ngift)
             End If
-            If tInfo(n).buyPort Then
+            If tInfo(i).buyPort Then
                 nport = doc.CreateElement("port")
-                nport.SetAttribute("name", tInfo(n).name)
+                nport.SetAttribute("name", tInfo(i).name)
                 doc.DocumentElement.AppendChild(nport)
             End If
         Next

@@ -168,7 +168,7 @@ Partial Public Class Form1
     End Sub
     Private Sub cPicBoxes()
         Dim territories, map1, colorName As Xml.XmlNode
-        Dim x, t As Long
+        Dim x As Long
         Dim cols As Xml.XmlDocument
 
 
@@ -179,7 +179,6 @@ Partial Public Class Form1
 
         cols = New Xml.XmlDocument()
         cols.Load(Application.StartupPath & "\colors.xml")
-        t = 0
         ' tInfo has one slot per entry in pnames; more territory nodes than that throws
         ' IndexOutOfRangeException, and fewer leave trailing slots at their defaults.
         ReDim tInfo(Common.Names.pnames.GetUpperBound(0))
@@ -223,7 +222,7 @@ Partial Public Class Form1
             With tInfo(x)
                 .owner = owner
                 .resources = Integer.Parse(colorName.Attributes("resources").Value)
-                .port = If(colorName.Attributes("port").Value = "yes", True, False)
+                .port = colorName.Attributes("port").Value = "yes"
                 .label = colorName.Attributes("name").Value
                 .fort = Integer.Parse(colorName.Attributes("fortification").Value)
 
@@ -231,7 +230,7 @@ Partial Public Class Form1
                 ' throws.
                 If colorName.Attributes("x").Value <> "" Then .xLabelCoord = Integer.Parse(colorName.Attributes("x").Value)
                 If colorName.Attributes("y").Value <> "" Then .yLabelCoord = Integer.Parse(colorName.Attributes("y").Value)
-                If colorName.Attributes("inc").Value <> "" Then .inc = If(Integer.Parse(colorName.Attributes("inc").Value) > 0, True, False)
+                If colorName.Attributes("inc").Value <> "" Then .inc = Integer.Parse(colorName.Attributes("inc").Value) > 0
 
                 Dim core As String = colorName.Attributes("core").Value
                 strcolor = core.Split(","c)
