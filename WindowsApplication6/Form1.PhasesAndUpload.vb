@@ -323,7 +323,7 @@ Partial Public Class Form1
         End If
         adTop.Navigate("http://www.turngame.example/program_leader.php")
     End Sub
-    Private Sub incorporationDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles beginNaval.Click
+    Private Sub incorporationDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuIncorporationDone.Click
         phase = "gifts"
         If gift Is Nothing OrElse gift.IsDisposed Then
             gift = New gifts

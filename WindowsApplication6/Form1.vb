@@ -31,7 +31,7 @@ Partial Public Class Form1
     Friend WithEvents finishTurn As System.Windows.Forms.MainMenu
     Friend WithEvents post As System.Windows.Forms.MenuItem
     Friend WithEvents incorporationDone As System.Windows.Forms.MainMenu
-    Friend WithEvents beginNaval As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuIncorporationDone As System.Windows.Forms.MenuItem
     Friend WithEvents mnuNavalDone As System.Windows.Forms.MenuItem
     Friend WithEvents mnuLandDone As System.Windows.Forms.MenuItem
     Friend WithEvents mnuBuyLandDone As System.Windows.Forms.MenuItem
@@ -45,7 +45,7 @@ Partial Public Class Form1
 
     Private debug As Boolean
     'boolean is false if program does not need to download info/resources
-    Private Sub Form1_Load1(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim ii As Integer
         If debug Then
@@ -56,10 +56,10 @@ Partial Public Class Form1
         End If
 
         Me.Text &= System.Reflection.Assembly.GetExecutingAssembly().GetName().Version.ToString
-        ' Order matters: loadPlayerInfo sets nation, which cPicBoxes uses to pick myColors and
+        ' Order matters: loadPlayerInfo sets nation, which loadMapInfo uses to pick myColors and
         ' each territory's core, and cSea must fill the sea arrays before labelSea reads them.
         loadPlayerInfo()
-        cPicBoxes()
+        loadMapInfo()
         cSea()
 
         Coords.cRegions.createUnitRegions(regions.unitRegions)
@@ -81,7 +81,7 @@ Partial Public Class Form1
 
         map.AllowDrop = True
 
-        createLandUnits1()
+        createLandUnits()
         createSeaUnits()
 
     End Sub
@@ -114,16 +114,16 @@ Partial Public Class Form1
         'load enemy version
         If nation <> "observer" Then
             Dim dip As Xml.XmlNode
-            Dim diplomacy As Xml.XmlAttributeCollection
+            Dim treaties As Xml.XmlAttributeCollection
             Dim treaty As Xml.XmlAttribute
             Dim p As Integer
             dip = gameInfo.SelectSingleNode("dip")
-            diplomacy = dip.Attributes
+            treaties = dip.Attributes
             ' ReDim makes Count + 1 slots, so with 3 attributes the indices run 0 to 3 and slot 3
             ' stays 0.
-            ReDim countryColors.diplomacy(diplomacy.Count)
+            ReDim countryColors.diplomacy(treaties.Count)
             p = 0
-            For Each treaty In diplomacy
+            For Each treaty In treaties
                 ' Attributes are read by the names a0, a1, ... up to Count - 1, not by the names
                 ' found, so a missing aN throws a NullReferenceException.
                 countryColors.diplomacy(p) = Integer.Parse(dip.Attributes("a" & p).Value)
@@ -166,16 +166,16 @@ Partial Public Class Form1
 
 
     End Sub
-    Private Sub cPicBoxes()
-        Dim territories, map1, colorName As Xml.XmlNode
+    Private Sub loadMapInfo()
+        Dim territories, gameInfo, territory As Xml.XmlNode
         Dim x As Long
         Dim cols As Xml.XmlDocument
 
 
-        Dim terr As Xml.XmlNodeList
-        map1 = mapInfo.SelectSingleNode("gameInfo")
+        Dim territoryNodes As Xml.XmlNodeList
+        gameInfo = mapInfo.SelectSingleNode("gameInfo")
 
-        territories = map1.SelectSingleNode("territories")
+        territories = gameInfo.SelectSingleNode("territories")
 
         cols = New Xml.XmlDocument()
         cols.Load(Application.StartupPath & "\colors.xml")
@@ -213,26 +213,26 @@ Partial Public Class Form1
 
         x = 0
 
-        terr = territories.SelectNodes("territory")
-        For Each colorName In terr
+        territoryNodes = territories.SelectNodes("territory")
+        For Each territory In territoryNodes
 
-            Dim owner As String = colorName.Attributes("owner").Value
+            Dim owner As String = territory.Attributes("owner").Value
 
 
             With tInfo(x)
                 .owner = owner
-                .resources = Integer.Parse(colorName.Attributes("resources").Value)
-                .port = colorName.Attributes("port").Value = "yes"
-                .label = colorName.Attributes("name").Value
-                .fort = Integer.Parse(colorName.Attributes("fortification").Value)
+                .resources = Integer.Parse(territory.Attributes("resources").Value)
+                .port = territory.Attributes("port").Value = "yes"
+                .label = territory.Attributes("name").Value
+                .fort = Integer.Parse(territory.Attributes("fortification").Value)
 
                 ' An empty x, y or inc leaves that field at its default, but a missing attribute
                 ' throws.
-                If colorName.Attributes("x").Value <> "" Then .xLabelCoord = Integer.Parse(colorName.Attributes("x").Value)
-                If colorName.Attributes("y").Value <> "" Then .yLabelCoord = Integer.Parse(colorName.Attributes("y").Value)
-                If colorName.Attributes("inc").Value <> "" Then .inc = Integer.Parse(colorName.Attributes("inc").Value) > 0
+                If territory.Attributes("x").Value <> "" Then .xLabelCoord = Integer.Parse(territory.Attributes("x").Value)
+                If territory.Attributes("y").Value <> "" Then .yLabelCoord = Integer.Parse(territory.Attributes("y").Value)
+                If territory.Attributes("inc").Value <> "" Then .inc = Integer.Parse(territory.Attributes("inc").Value) > 0
 
-                Dim core As String = colorName.Attributes("core").Value
+                Dim core As String = territory.Attributes("core").Value
                 strcolor = core.Split(","c)
                 ' core is a comma list; the player's own nation is preferred, otherwise the first
                 ' entry. With "spain,portugal", nation portugal gives portugal and nation france
@@ -342,7 +342,7 @@ Partial Public Class Form1
         Me.finishTurn = New System.Windows.Forms.MainMenu(Me.components)
         Me.post = New System.Windows.Forms.MenuItem
         Me.incorporationDone = New System.Windows.Forms.MainMenu(Me.components)
-        Me.beginNaval = New System.Windows.Forms.MenuItem
+        Me.mnuIncorporationDone = New System.Windows.Forms.MenuItem
         Me.econDone = New System.Windows.Forms.MainMenu(Me.components)
         Me.mnueconDone = New System.Windows.Forms.MenuItem
         Me.buyCityDone = New System.Windows.Forms.MainMenu(Me.components)
@@ -545,9 +545,9 @@ Partial Public Class Form1
         '
         'incorporationDone
         '
-        Me.incorporationDone.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.beginNaval})
-        Me.beginNaval.Index = 0
-        Me.beginNaval.Text = "Continue to Gifts"
+        Me.incorporationDone.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuIncorporationDone})
+        Me.mnuIncorporationDone.Index = 0
+        Me.mnuIncorporationDone.Text = "Continue to Gifts"
         '
         'econDone
         '

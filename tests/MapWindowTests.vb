@@ -183,7 +183,7 @@ Public Class MapWindowTests
         ' Incorporating a territory with a city costs four times its resources.
         Game.click(w, "grenada")
         Assert.Equal(money - 30 - economicDevelopment.cost(3) - 8, buy.rs)
-        w.beginNaval.PerformClick()
+        w.mnuIncorporationDone.PerformClick()
         Dim gift As gifts = Game.field(w, "gift")
         gift.ComboBox2.SelectedIndex = Array.IndexOf(countryColors.nNames, "portugal")
         Game.click(w, "palma")
