@@ -4,17 +4,17 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Private Sub myTerritoryHandler_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim landown As Color = referenceMap.GetPixel(MousePosition.X - Me.map.Left - Me.DesktopBounds.Left, MousePosition.Y - Me.map.Top - Me.DesktopBounds.Top - 175)
+        Dim pixel As Color = referenceMap.GetPixel(MousePosition.X - Me.map.Left - Me.DesktopBounds.Left, MousePosition.Y - Me.map.Top - Me.DesktopBounds.Top - 175)
         ' The territory id is packed into the pixel colour as R + B * 256, so R = 10 and B = 1
         ' give id 266. The same formula is repeated in the range check below.
-        Dim territoryName As String = terr((landown.R + landown.B * 256))
+        Dim territoryName As String = terr((pixel.R + pixel.B * 256))
         ' Colour R = 0, B = 0 is not a territory. Such clicks change nothing except refreshing the
         ' money display at the end.
-        If landown.R <> 0 Or landown.B <> 0 Then
+        If pixel.R <> 0 Or pixel.B <> 0 Then
             ' Ids up to one past the upper bound of territoryRegions are land territories. Larger
             ' ids fall to the Else branch, which treats the click as a sea zone for ship
             ' placement.
-            If (landown.B * 256 + landown.R <= regions.territoryRegions.GetUpperBound(0) + 1) Then
+            If (pixel.B * 256 + pixel.R <= regions.territoryRegions.GetUpperBound(0) + 1) Then
                 Dim tIndex As Integer = Array.IndexOf(Names.pnames, territoryName)
                 Dim own As String = Me.tInfo(tIndex).owner
                 Dim incorporated As Boolean = Me.tInfo(tIndex).inc
@@ -22,28 +22,28 @@ Partial Public Class Form1
                 Dim res As Integer = Me.tInfo(tIndex).resources
                 Dim ecDev As Boolean = Me.tInfo(tIndex).econDev
                 Dim core As String = Me.tInfo(tIndex).core
-                Dim limit As Boolean
+                Dim paid As Boolean
                 ' Each phase acts only while its dialog is open. If the dialog has been closed,
                 ' the click reopens a new dialog instead of acting on the territory.
                 If (phase = "incorporation") Then
                     If (Not incBox Is Nothing And incBox.IsDisposed = False) Then
                         If (own = FORMREF.nation) And (incorporated = False) Then
-                            limit = False
+                            paid = False
                             ' Incorporation costs four times the territory's resources when it has
                             ' a city and twice otherwise. With res = 3 that is 12 or 6. Nothing is
                             ' charged or changed if the balance would go negative.
                             If fort Then
                                 If (buy.rs - res * 4 >= 0) Then
                                     buy.rs = buy.rs - res * 4
-                                    limit = True
+                                    paid = True
                                 End If
                             Else
                                 If buy.rs - res * 2 >= 0 Then
                                     buy.rs = buy.rs - res * 2
-                                    limit = True
+                                    paid = True
                                 End If
                             End If
-                            If limit Then
+                            If paid Then
                                 Me.tInfo(tIndex).inc = True
                                 Call labelTerritories(tIndex)
                                 ' newInc records that the incorporation happened during this
@@ -278,8 +278,8 @@ Partial Public Class Form1
                 If Not buyships Is Nothing Then
                     If buyships.IsDisposed = False Then
                         If buyships.btnPurchase.Enabled = False Then
-                            Dim test As Boolean
-                            test = False
+                            Dim portNearby As Boolean
+                            portNearby = False
                             Dim i As Long
                             ' seaReference lists the land territories bordering this sea zone.
                             ' Ships may be placed only if at least one of them is incorporated,
@@ -289,13 +289,13 @@ Partial Public Class Form1
                                 tIndex = Array.IndexOf(Names.pnames, moveRefs.seaReference(Array.IndexOf(Names.snames, territoryName))(i))
                                 If (tIndex >= 0) Then
                                     If (tInfo(tIndex).inc = True And tInfo(tIndex).port = True And tInfo(tIndex).owner = FORMREF.nation) Then
-                                        test = True
+                                        portNearby = True
                                     End If
                                 ElseIf (tIndex = -1 And debug = True) Then
                                     MsgBox(territoryName & "," & i & "," & moveRefs.seaReference(Array.IndexOf(Names.snames, territoryName))(i))
                                 End If
                             Next
-                            If (test = True) Then
+                            If (portNearby = True) Then
                                 Dim font1 As Font
                                 font1 = New Font("Times New Roman", 8, FontStyle.Bold)
                                 Dim brush As SolidBrush
