@@ -11,37 +11,37 @@ Partial Public Class Form1
     Private Sub paintLandUnits(ByRef unit As Common.UnitBox, ByVal number As Integer) 'gets called when loading game.
         Dim largeSizeFont As New Font("Times New Roman", 8, FontStyle.Bold)
         Dim smallSizeFont As New Font("Times New Roman", 6, FontStyle.Bold)
-        Dim letterAnchor As New SolidBrush(Color.Black)
+        Dim blackBrush As New SolidBrush(Color.Black)
         Dim unitNames As String() = {"infantry", "calvary", "artillery", "knight", "general"}
         Dim lUnits As Object() = {units.infantrylbl, units.calvarylbl, units.artillerylbl, units.knightlbl, units.generallbl}
         Dim uImages As Image() = {infantry.Image, calvary.Image, artillery.Image, knight.Image, general.Image}
         ' unit.unitType must be one of these five names, and the three arrays must stay in the
         ' same order, because one index picks the name, label offsets and icon together.
         Dim index As Long = Array.IndexOf(unitNames, unit.unitType)
-        Const umover As Integer = 0
-        Const gover As Integer = 1
+        Const labelX As Integer = 0
+        Const labelY As Integer = 1
 
         ' Drawing goes onto a copy, so the shared icon image keeps no count from earlier calls.
-        Dim b = New Bitmap(uImages(index))
-        Dim e As Graphics = Graphics.FromImage(b)
+        Dim bmp = New Bitmap(uImages(index))
+        Dim g As Graphics = Graphics.FromImage(bmp)
         ' One digit uses the 8pt font and two digits the 6pt font, shifted 1px left. From 100 up
         ' only "#" is drawn, and the exact count is shown in a tooltip.
         If number < 10 Then
-            e.DrawString(number.ToString(), largeSizeFont, letterAnchor, lUnits(index)(umover), lUnits(index)(gover))
+            g.DrawString(number.ToString(), largeSizeFont, blackBrush, lUnits(index)(labelX), lUnits(index)(labelY))
         ElseIf number < 100 Then
-            e.DrawString(number.ToString(), smallSizeFont, letterAnchor, lUnits(index)(umover) - 1, lUnits(index)(gover))
+            g.DrawString(number.ToString(), smallSizeFont, blackBrush, lUnits(index)(labelX) - 1, lUnits(index)(labelY))
         Else
-            e.DrawString("#", largeSizeFont, letterAnchor, lUnits(index)(umover) - 1, lUnits(index)(gover))
+            g.DrawString("#", largeSizeFont, blackBrush, lUnits(index)(labelX) - 1, lUnits(index)(labelY))
             tip.SetToolTip(unit, number.ToString())
         End If
-        unit.Image = b
-        e.Dispose() : largeSizeFont.Dispose() : smallSizeFont.Dispose() : letterAnchor.Dispose()
+        unit.Image = bmp
+        g.Dispose() : largeSizeFont.Dispose() : smallSizeFont.Dispose() : blackBrush.Dispose()
     End Sub
 
     ' The land unit outlines come first in unitRegions, in this order.
     Dim landShapes As String() = {"calvary", "artillery", "general", "infantry", "knight"}
 
-    Private Sub createLandUnits1() 'gets called when loading game: a UnitBox for every land unit of the map file.
+    Private Sub createLandUnits() 'gets called when loading game: a UnitBox for every land unit of the map file.
         Dim placed(Common.Names.pnames.GetUpperBound(0)) As Integer
         Dim xUnit As Xml.XmlNode
         ' unitMap is black but where a unit stands, which is filled in its owner's colour.
@@ -169,12 +169,12 @@ Partial Public Class Form1
         ' bounding-box centre, 25px left. With lowestX 100 and largestX 161, 100 + 30.5 - 25 gives
         ' 105.5, which rounds to 106 in the Integer.
         Dim at As Point = labelPoint(k2, xseaCoords(k), yseaCoords(k))
-        Dim letterAnchor As New SolidBrush(Color.Black)
+        Dim blackBrush As New SolidBrush(Color.Black)
         Dim draw As Graphics 'allows us to fill terrs with continent
         Dim f As New Font(Font, FontStyle.Bold)
         draw = Graphics.FromImage(map.Image)
 
-        draw.DrawString(sealabel(k), f, letterAnchor, at.X, at.Y)
+        draw.DrawString(sealabel(k), f, blackBrush, at.X, at.Y)
         draw.Dispose()
     End Sub
 
@@ -183,9 +183,9 @@ Partial Public Class Form1
         'label fort
         'label ownership
         'label the resource
-        Dim letterAnchor As New SolidBrush(Color.Black)
-        Dim yellowColor As New SolidBrush(Color.Yellow)
-        Dim whiteColor As New SolidBrush(Color.White)
+        Dim blackBrush As New SolidBrush(Color.Black)
+        Dim yellowBrush As New SolidBrush(Color.Yellow)
+        Dim whiteBrush As New SolidBrush(Color.White)
         Dim at As Point = labelPoint(k, tInfo(k).xLabelCoord, tInfo(k).yLabelCoord)
         Dim x As Integer = at.X
         Dim y As Integer = at.Y
@@ -212,13 +212,13 @@ Partial Public Class Form1
 
         'label name of terr and resource:
         If tInfo(k).resources < 10 Then
-            draw.DrawString(tInfo(k).label, f, letterAnchor, x, y)
-            draw.FillEllipse(letterAnchor, x, y + 15, 15, 15)
-            draw.DrawString(tInfo(k).resources.ToString, f, whiteColor, x + 2, y + 17)
+            draw.DrawString(tInfo(k).label, f, blackBrush, x, y)
+            draw.FillEllipse(blackBrush, x, y + 15, 15, 15)
+            draw.DrawString(tInfo(k).resources.ToString, f, whiteBrush, x + 2, y + 17)
         Else
-            draw.DrawString(tInfo(k).label, f, letterAnchor, x, y)
-            draw.FillEllipse(letterAnchor, x, y + 15, 20, 20)
-            draw.DrawString(tInfo(k).resources.ToString, f, whiteColor, x + 1, y + 18)
+            draw.DrawString(tInfo(k).label, f, blackBrush, x, y)
+            draw.FillEllipse(blackBrush, x, y + 15, 20, 20)
+            draw.DrawString(tInfo(k).resources.ToString, f, whiteBrush, x + 1, y + 18)
         End If
 
         If tInfo(k).port = True Then
@@ -227,9 +227,9 @@ Partial Public Class Form1
 
         If tInfo(k).fort > 0 Then
             ' A 15px yellow disc inside a 17px black one leaves a 1px border.
-            draw.FillEllipse(letterAnchor, x + 15, y - 16, 17, 17)
-            draw.FillEllipse(yellowColor, x + 16, y - 15, 15, 15)
-            draw.DrawString(tInfo(k).fort.ToString, f, letterAnchor, x + 18, y - 13)
+            draw.FillEllipse(blackBrush, x + 15, y - 16, 17, 17)
+            draw.FillEllipse(yellowBrush, x + 16, y - 15, 15, 15)
+            draw.DrawString(tInfo(k).fort.ToString, f, blackBrush, x + 18, y - 13)
         End If
 
         draw.Dispose()
