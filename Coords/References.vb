@@ -16,7 +16,7 @@ Module References
         alwsborgCoords, norkopingCoords, stockholmCoords, kopparbergCoords, vasternorrlandCoords, vasterbottenCoords, norbottenCoords, _
         lappiCoords, vaasaCoords, koupioCoords, helsinkiCoords, kotkaCoords, nikelCoords, kirovskCoords, keretsCoords, lenderyCoords, serdobolCoords, novgorodCoords, pskovCoords, _
         onegaCoords, volochekCoords, tverCoords, podolskCoords, moscowCoords, kolomnoCoords, vladimirCoords, yaroslaviCoords, arkhangelskCoords, rybinskCoords, vologdaCoords, maturovoCoords, _
-        mezenCoords, vazhgortCoords, koslanCoords, olindigaCoords, ustTsilMaCoords, nizhnyayaPeshaCoords, yaregacCoords, irayelCoords, usinskCoords, kramatorskCoords, _
+        mezenCoords, vazhgortCoords, koslanCoords, olindigaCoords, ustTsilMaCoords, nizhnyayaPeshaCoords, yaregaCoords, irayelCoords, usinskCoords, kramatorskCoords, _
         caffaCoords, tanaCoords, trebizondCoords, samsunCoords, kayseriCoords, konyaCoords, bursaCoords, germiyanCoords, smyrnaCoords, constantinopleCoords, _
         greeceCoords, macedoniaCoords, bosniaCoords, serbiaCoords, wallachiaCoords, _
         belfastCoords, dublinCoords, highlandsCoords, edinburghCoords, numbriaCoords, walesCoords, birminghamCoords, londonCoords, _
@@ -32,7 +32,7 @@ Module References
         kirovCoords, nizhniyCoords, igraCoords, kazanCoords, alatyrCoords, samaraCoords, penzaCoords, tambovCoords, gryaziCoords, yelanCoords, saraiCoords, itilCoords, astrakhanCoords, kizlyarCoords, _
         krasnodarCoords, derbentCoords, tblilisiCoords, dulgadirCoords, omanCoords, riyadhCoords, sakakaCoords, khairbarCoords, jabrinCoords, qutifCoords, hamdaCoords, jebeldhannaCoords, abailiCoords, sharjahCoords, _
         berarCoords, ahmeanagarCoords, bidarCoords, bombayCoords, raizanCoords, _
-        truitskodeckorskaCoords, ustkulomCoords, nyrobCoords, kochevoCoords, permCoords, vereshchaginCoords, osaCoords, ufaCoords, zlatoustCoords, makatCoords, orenburgCoords, novyyCoords, muryiakCoords, orskCoords, magnitogorskCoords, bashkirCoords, _
+        truitskodechorskaCoords, ustkulomCoords, nyrobCoords, kochevoCoords, permCoords, vereshchaginCoords, osaCoords, ufaCoords, zlatoustCoords, makatCoords, orenburgCoords, novyyCoords, muryiakCoords, orskCoords, magnitogorskCoords, bashkirCoords, _
         sverdlovskCoords, irbitCoords, turinskCoords, revdaCoords, nizhniytagilCoords, ivdelCoords, taviaCoords, urayCoords, mezhdurechenskyCoords, taraCoords, omskCoords, kupeyskCoords, atabasarCoords, truitskCoords, saryshagenCoords, _
         voyvozCoords, naryanmarCoords, pechoraCoords, ovdelCoords, intaCoords, berezovaCoords, pionerskyCoords, verkutaCoords, igramCoords, serovCoords, selekhardCoords, syrgutCoords, ikonirskCoords, serdyloskCoords, atkasCoords, _
         chilliCoords, bayhonyrCoords, _
