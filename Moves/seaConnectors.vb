@@ -18,12 +18,7 @@ Module seaConnectors
     Friend baltic() = New Object() {"rostok", "magdeburg", "szezcein", "prussia", "kaunas", "teutonicOrder", "gotland", "halland", "norkoping", "stockholm"}
     Friend bothnia() = New Object() {"stockholm", "vasternorrland", "vasterbotten", "norbotten", "lappi", "vaasa", "helsinki", "kotka", "novgorod", "teutonicOrder", "saarema"}
     Friend nAtlantic() = New Object() {"highlands", "edinburgh", "belfast"}
-    ''' <summary>
-    ''' Visual Basic identifiers ignore case, so icelandstraits here, and costaDelsol, eindian,
-    ''' goodhope and santamaria below, are the same names as their mixed-case spellings. Only the
-    ''' quoted strings inside the arrays are compared with case.
-    ''' </summary>
-    Friend icelandstraits() = New Object() {"iceland"}
+    Friend icelandStraits() = New Object() {"iceland"}
     Friend irish() = New Object() {"edinburgh", "belfast", "dublin", "numbria", "wales", "london"}
     Friend mAtlantic() = New Object() {"belfast", "dublin"}
     Friend english() = New Object() {"london", "brussels", "rouen", "britanny"}
@@ -32,7 +27,7 @@ Module seaConnectors
     Friend gibralter() = New Object() {"portugal", "seville", "tangier", "rabitsal", "marrakesh"}
     Friend scAtlantic() = New Object() {"madiera"}
     Friend canary() = New Object() {"canaryislands", "marrakesh", "agadir", "tarfava"}
-    Friend costaDelsol() = New Object() {"tangier", "meknes", "mostaganem", "elasnam", "seville", "grenada", "cordoba"}
+    Friend costaDelSol() = New Object() {"tangier", "meknes", "mostaganem", "elasnam", "seville", "grenada", "cordoba"}
     Friend costaBrava() = New Object() {"cordoba", "barcelona", "palma", "sardinia", "corsica", "toulouse", "savoy", "nitaly"}
     Friend wMed() = New Object() {"elasnam", "kabylia", "tunis", "sicily", "sardinia"}
     Friend tyrrhenian() = New Object() {"sardinia", "sicily", "corsica", "naples", "papal", "nitaly"}
@@ -55,13 +50,13 @@ Module seaConnectors
     Friend neAtlantic() = New Object() {""}
     Friend ncAtlantic() = New Object() {""}
     Friend cAtlantic() = New Object() {""}
-    Friend eindian() = New Object() {""}
+    Friend eIndian() = New Object() {""}
     Friend formosa() = New Object() {""}
     Friend mozambique() = New Object() {""}
-    Friend goodhope() = New Object() {""}
+    Friend goodHope() = New Object() {""}
 
     Friend skeleton() = New Object() {""}
-    Friend santamaria() = New Object() {""}
+    Friend santaMaria() = New Object() {""}
     Friend sAtlantic() = New Object() {""}
     Friend guinea() = New Object() {""}
     Friend ivory() = New Object() {""}
