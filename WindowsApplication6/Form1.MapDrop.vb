@@ -53,8 +53,8 @@ Partial Public Class Form1
                 End If
             ElseIf dragging.unittype = "calvary" Or dragging.unittype = "general" Or dragging.unittype = "knight" Then
                 If Array.IndexOf(pnames, dragging.startcountry) > -1 Then
-                    Dim siege As Object = 0
-                    Dim walled As Object = 0
+                    Dim siege As Integer = 0
+                    Dim walled As Integer = 0
                     Dim xNodeList As XmlNodeList
                     Dim xNode As XmlNode
                     ' Siege stays 0 when the target is the start territory or one step away. Only
