@@ -323,7 +323,7 @@ Partial Public Class Form1
                                         g.Dispose()
                                         ' unitRegions holds the five land unit shapes at 0 to 4,
                                         ' then the ship shapes, so ships start at offset 5.
-                                        u.Region = New Region(regions.unitRegions(i2 + 5))
+                                        u.Region = New Region(regions.unitRegions(i2 + landShapes.Length))
                                         u.Visible = True
                                         u.BringToFront()
                                         u.Image = bmp

@@ -86,7 +86,7 @@ Partial Public Class Form1
             Dim i As Integer = Array.IndexOf(shipNames, u.unitType)
             Dim k As Integer = Array.IndexOf(Common.Names.snames, u.startCountry)
             ' Ship outlines follow the five land unit outlines in unitRegions.
-            placeUnit(u, u.owner, i + 5, labelPoint(k + Common.Names.pnames.Length, xseaCoords(k), yseaCoords(k)), placed(k), draw)
+            placeUnit(u, u.owner, i + landShapes.Length, labelPoint(k + Common.Names.pnames.Length, xseaCoords(k), yseaCoords(k)), placed(k), draw)
             placed(k) += 1
             u.endx = u.Left
             u.endy = u.Top
