@@ -74,6 +74,7 @@ Partial Public Class Form1
         Dim cargoTop As Integer() = {0, 0, 30}
         Dim placed(Common.Names.snames.GetUpperBound(0)) As Integer
         Dim xShip As Xml.XmlNode
+        Dim countFont As New Font("Times New Roman", 8, FontStyle.Bold)
         Dim draw As Graphics = Graphics.FromImage(Common.Common.unitMap)
         For Each xShip In mapInfo.SelectNodes("gameInfo/seaUnits/ship")
             Dim u As New Common.ShipBox
@@ -92,7 +93,8 @@ Partial Public Class Form1
             u.endy = u.Top
             Dim bmp As New Bitmap(pBox(i).Image)
             Dim g As Graphics = Graphics.FromImage(bmp)
-            g.DrawString(u.number.ToString(), New Font("Times New Roman", 8, FontStyle.Bold), Brushes.Black, label(i)(0), label(i)(1))
+            g.DrawString(u.number.ToString(), countFont, Brushes.Black, label(i)(0), label(i)(1))
+            g.Dispose()
             u.Image = bmp
             If u.unitType = "merchantmen" Then
                 AddHandler u.DragDrop, AddressOf myLoadMerchantmen_dragDrop
@@ -137,7 +139,7 @@ Partial Public Class Form1
                 End If
             Next
         Next
-        draw.Dispose()
+        draw.Dispose() : countFont.Dispose()
     End Sub
 
     ''' <summary>
